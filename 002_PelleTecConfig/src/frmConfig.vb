@@ -155,7 +155,7 @@ Public Class frmConfig
             For Each sProfileName As String In ProfileNames
                 ' The list holds each profile's Item value rather than its name, and the selection
                 ' handler looks that text up as a description.
-                cmbMD3ConfigNames.Items.Add(config.Item(sProfileName))
+                cmbMD3ConfigNames.Items.Add(config.MDDescriptionForProfile(sProfileName))
             Next
             cmbMD3ConfigNames.Text = config.DefaultMDProfileName
         End If
@@ -171,7 +171,7 @@ Public Class frmConfig
             Dim ProfileNames() As String = config.MDProfileNames
 
             For Each sProfileName As String In ProfileNames
-                cmbMEzyConfigNames.Items.Add(config.Item(sProfileName))
+                cmbMEzyConfigNames.Items.Add(config.MDDescriptionForProfile(sProfileName))
             Next
             cmbMEzyConfigNames.Text = config.DefaultMDProfileName
         End If
@@ -183,7 +183,7 @@ Public Class frmConfig
         ' The combo is filled only by auto-detect, after oBC has been set, so oBC is always
         ' assigned by the time a selection fires this handler.
         txtMisaviaServer.Text = oBC.BCServerNameForProfile(sProfileName)
-        txtMisaviaDatabase.Text = oBC.Item(sProfileName)
+        txtMisaviaDatabase.Text = oBC.BCDatabaseNameForProfile(sProfileName)
         txtMisaviaUser.Text = oBC.BCUserNameForProfile(sProfileName)
         ' An empty user name for the profile means a trusted connection. Any named user gets the
         ' constant password, not one read from the profile.

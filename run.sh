@@ -1,0 +1,55 @@
+#!/usr/bin/env bash
+# PelleTec: install what the machine lacks, build, test and start the programs.
+#   ./run.sh test     install Mono and Xvfb when missing, build everything, run all tests
+#   ./run.sh config   start PelleTecConfig (edits bin/PelleTec.exe.config)
+#   ./run.sh start    start PelleTec (add -register to open the Register dialog)
+#   ./run.sh stubs    start the stand-ins of stubs/ and lay their PelleTec.exe.config into bin/
+set -euo pipefail
+cd "$(dirname "$0")"
+ROOT=$PWD
+export MONO_IOMAP=all
+
+install() {
+  if ! command -v mono >/dev/null || ! command -v Xvfb >/dev/null; then
+    apt-get update
+    DEBIAN_FRONTEND=noninteractive apt-get install -y mono-complete xvfb
+  fi
+}
+
+display() {
+  if [ -z "${DISPLAY:-}" ]; then
+    Xvfb :99 -screen 0 1280x1024x24 >/dev/null 2>&1 &
+    export DISPLAY=:99
+    sleep 1
+  fi
+}
+
+build() {
+  dotnet build "$ROOT/PelleTec.slnx" -nologo -v quiet
+}
+
+run_tests() {
+  local failed=0 passed=0 total=0 fails=0 out
+  for dll in 002_PelleTecConfig/tests/bin/Debug/net48/PelleTecConfig.Tests.dll; do
+    out=$(mono "$HOME/.nuget/packages/xunit.runner.console/2.9.3/tools/net472/xunit.console.exe" "$dll" -noshadow -parallel none 2>&1) || failed=1
+    echo "$out"
+    local line
+    line=$(echo "$out" | grep -E '^=== TEST EXECUTION SUMMARY|Total: [0-9]+' | grep -oE 'Total: [0-9]+, Errors: [0-9]+, Failed: [0-9]+, Skipped: [0-9]+' | tail -1)
+    [ -n "$line" ] || { failed=1; continue; }
+    local t f e s
+    t=$(echo "$line" | sed -E 's/Total: ([0-9]+).*/\1/')
+    e=$(echo "$line" | sed -E 's/.*Errors: ([0-9]+).*/\1/')
+    f=$(echo "$line" | sed -E 's/.*Failed: ([0-9]+).*/\1/')
+    s=$(echo "$line" | sed -E 's/.*Skipped: ([0-9]+).*/\1/')
+    passed=$((passed + t - f - s)); fails=$((fails + f + e))
+  done
+  echo "$passed passed, $fails failed"
+  [ "$failed" = 0 ] && [ "$fails" = 0 ]
+}
+
+case "${1:-}" in
+  test) install; build; display; run_tests ;;
+  config) display; exec mono bin/PelleTecConfig.exe ;;
+  start) shift; display; exec mono bin/PelleTec.exe "$@" ;;
+  *) sed -n '2,7p' "$0"; exit 2 ;;
+esac
