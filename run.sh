@@ -28,9 +28,20 @@ build() {
   dotnet build "$ROOT/PelleTec.slnx" -nologo -v quiet
 }
 
+# The stand-ins of stubs/: the licensing service on 127.0.0.1:8081.
+start_stubs() {
+  dotnet "$ROOT/stubs/LicensingStandIn/bin/Debug/net10.0/LicensingStandIn.dll" --port 8081 >"$1/licensing.log" 2>&1 &
+  STUB_PIDS="$!"
+  for _ in $(seq 50); do
+    grep -q listening "$1/licensing.log" && return 0
+    sleep 0.2
+  done
+  echo "a stand-in did not start" >&2; return 1
+}
+
 run_tests() {
   local failed=0 passed=0 total=0 fails=0 out
-  for dll in 002_PelleTecConfig/tests/bin/Debug/net48/PelleTecConfig.Tests.dll; do
+  for dll in 00*/tests/bin/Debug/net48/*.Tests.dll; do
     out=$(mono "$HOME/.nuget/packages/xunit.runner.console/2.9.3/tools/net472/xunit.console.exe" "$dll" -noshadow -parallel none 2>&1) || failed=1
     echo "$out"
     local line
@@ -48,7 +59,12 @@ run_tests() {
 }
 
 case "${1:-}" in
-  test) install; build; display; run_tests ;;
+  test)
+    install; build; display
+    logs=$(mktemp -d)
+    start_stubs "$logs"
+    trap 'kill $STUB_PIDS 2>/dev/null' EXIT
+    run_tests ;;
   config) display; exec mono bin/PelleTecConfig.exe ;;
   start) shift; display; exec mono bin/PelleTec.exe "$@" ;;
   *) sed -n '2,7p' "$0"; exit 2 ;;

@@ -385,6 +385,21 @@ Partial Public Class MyEVMELIXDataSet
         Return type
     End Function
     
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Delegate Sub DMS_ITEMRowChangeEventHandler(ByVal sender As Object, ByVal e As DMS_ITEMRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Delegate Sub CM_PATIENTRowChangeEventHandler(ByVal sender As Object, ByVal e As CM_PATIENTRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Delegate Sub DMS_MDRowChangeEventHandler(ByVal sender As Object, ByVal e As DMS_MDRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Delegate Sub MD_DOCUMENTRowChangeEventHandler(ByVal sender As Object, ByVal e As MD_DOCUMENTRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Delegate Sub DMS_CONTROLRowChangeEventHandler(ByVal sender As Object, ByVal e As DMS_CONTROLRowChangeEvent)
+    
     '''<summary>
     '''Represents the strongly named DataTable class.
     '''</summary>
@@ -571,6 +586,3995 @@ Partial Public Class MyEVMELIXDataSet
         <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Event DMS_ITEMRowChanged As DMS_ITEMRowChangeEventHandler
         
+    End Class
+    
+    '''<summary>
+    '''Represents the strongly named DataTable class.
+    '''</summary>
+    Partial Public Class CM_PATIENTDataTable
+        Inherits Global.System.Data.TypedTableBase(Of CM_PATIENTRow)
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property OCCUPATION_IDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnOCCUPATION_ID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property STATUS_CODEColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSTATUS_CODE
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property COUNTRY_OF_BIRTH_IDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCOUNTRY_OF_BIRTH_ID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property DOBColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDOB
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property DECEASED_DATEColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDECEASED_DATE
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property PHONE_HOMEColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPHONE_HOME
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property PHONE_WORKColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPHONE_WORK
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property PHONE_MOBILEColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPHONE_MOBILE
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property FAXColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFAX
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property STREET_LINE_1Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSTREET_LINE_1
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property STREET_LINE_2Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSTREET_LINE_2
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property STREET_LINE_3Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSTREET_LINE_3
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property CITYColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCITY
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property POSTCODEColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPOSTCODE
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property P_STREET_LINE_1Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnP_STREET_LINE_1
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property P_STREET_LINE_2Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnP_STREET_LINE_2
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property P_STREET_LINE_3Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnP_STREET_LINE_3
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property P_CITYColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnP_CITY
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property P_POSTCODEColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnP_POSTCODE
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property PREFERRED_DOCTORColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPREFERRED_DOCTOR
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property CHART_NOColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCHART_NO
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property CHART_NO_PERSONALColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCHART_NO_PERSONAL
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property CHART_STATUS_CODEColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCHART_STATUS_CODE
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property PENSION_NOColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPENSION_NO
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property PENSION_CODEColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPENSION_CODE
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property PENSION_EXPIRY_DATEColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPENSION_EXPIRY_DATE
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property DVA_NOColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDVA_NO
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property SAFETY_NET_NOColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSAFETY_NET_NO
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property REFERRING_DOCTORColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnREFERRING_DOCTOR
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property REFERRING_DATEColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnREFERRING_DATE
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property REFERRING_CODEColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnREFERRING_CODE
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property INSURANCE_COMPANY_IDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnINSURANCE_COMPANY_ID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property INSURANCE_NOColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnINSURANCE_NO
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property INSURANCE_TYPEColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnINSURANCE_TYPE
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property MEDICARE_NOColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMEDICARE_NO
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property MEDICARE_INDEXColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMEDICARE_INDEX
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property MEDICARE_EXPIRY_DATEColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMEDICARE_EXPIRY_DATE
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property PHARM_CODE_1Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPHARM_CODE_1
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property PHARM_CODE_2Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPHARM_CODE_2
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property RESEARCHColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnRESEARCH
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property DATE_HCCColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDATE_HCC
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property STATEMENT_HOLDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSTATEMENT_HOLD
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property STAMP_CREATED_USER_IDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSTAMP_CREATED_USER_ID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property STAMP_CREATED_DATETIMEColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSTAMP_CREATED_DATETIME
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property STAMP_USER_IDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSTAMP_USER_ID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property STAMP_ACTION_CODEColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSTAMP_ACTION_CODE
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property STAMP_DATETIMEColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSTAMP_DATETIME
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property HEAD_OF_FAMILY_IDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnHEAD_OF_FAMILY_ID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property RECEIVE_SMSColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnRECEIVE_SMS
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property ROW_VERSIONColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnROW_VERSION
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property DEFAULT_PHONEColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDEFAULT_PHONE
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property PREFERRED_DOCTOR_LOCATIONColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPREFERRED_DOCTOR_LOCATION
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property INSURANCE_COMPANY_NAMEColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnINSURANCE_COMPANY_NAME
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property DispensingFeeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDispensingFee
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property DefaultIdTypeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDefaultIdType
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property ePRESCRIBING_TYPEColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnePRESCRIBING_TYPE
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property IS_CTG_PBS_REGISTEREDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnIS_CTG_PBS_REGISTERED
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property PREFERRED_CONTACTColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPREFERRED_CONTACT
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property ALIASSURNAMEColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnALIASSURNAME
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property ALIASFIRSTNAMEColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnALIASFIRSTNAME
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property PCEHR_UPLOAD_CONSENTColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPCEHR_UPLOAD_CONSENT
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property PCEHR_STATUS_IDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPCEHR_STATUS_ID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property PCEHR_STATUS_LAST_CHECKED_DATEColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPCEHR_STATUS_LAST_CHECKED_DATE
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property COUNTRY_OF_BIRTH_ID2Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCOUNTRY_OF_BIRTH_ID2
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property YEAR_ARRIVALColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnYEAR_ARRIVAL
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property INTERPRETER_REQUIREDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnINTERPRETER_REQUIRED
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property PREFERRED_MAILING_ADDRESSColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPREFERRED_MAILING_ADDRESS
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property CM_PATIENT_GUIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCM_PATIENT_GUID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property TRANSGENDERColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTRANSGENDER
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property MEDICARE_GENDER_CODEColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMEDICARE_GENDER_CODE
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+         Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As CM_PATIENTRow
+            Get
+                Return CType(Me.Rows(index),CM_PATIENTRow)
+            End Get
+        End Property
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Event CM_PATIENTRowChanging As CM_PATIENTRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Event CM_PATIENTRowChanged As CM_PATIENTRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Event CM_PATIENTRowDeleting As CM_PATIENTRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Event CM_PATIENTRowDeleted As CM_PATIENTRowChangeEventHandler
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Overloads Sub AddCM_PATIENTRow(ByVal row As CM_PATIENTRow)
+            Me.Rows.Add(row)
+        End Sub
+        
+    End Class
+    
+    '''<summary>
+    '''Represents the strongly named DataTable class.
+    '''</summary>
+    Partial Public Class DMS_CONTROLDataTable
+        Inherits Global.System.Data.TypedTableBase(Of DMS_CONTROLRow)
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Overloads Function AddDMS_CONTROLRow(ByVal SUBFOLDER_COUNT As Integer, ByVal LEAFLET_SUBFOLDER_COUNT As Integer, ByVal ROW_VERSION() As Byte) As DMS_CONTROLRow
+            Dim rowDMS_CONTROLRow As DMS_CONTROLRow = CType(Me.NewRow,DMS_CONTROLRow)
+            Dim columnValuesArray() As Object = New Object() {SUBFOLDER_COUNT, LEAFLET_SUBFOLDER_COUNT, ROW_VERSION}
+            rowDMS_CONTROLRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowDMS_CONTROLRow)
+            Return rowDMS_CONTROLRow
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As DMS_CONTROLDataTable = CType(MyBase.Clone,DMS_CONTROLDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New DMS_CONTROLDataTable()
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Friend Sub InitVars()
+            Me.columnSUBFOLDER_COUNT = MyBase.Columns("SUBFOLDER_COUNT")
+            Me.columnLEAFLET_SUBFOLDER_COUNT = MyBase.Columns("LEAFLET_SUBFOLDER_COUNT")
+            Me.columnROW_VERSION = MyBase.Columns("ROW_VERSION")
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Private Sub InitClass()
+            Me.columnSUBFOLDER_COUNT = New Global.System.Data.DataColumn("SUBFOLDER_COUNT", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSUBFOLDER_COUNT)
+            Me.columnLEAFLET_SUBFOLDER_COUNT = New Global.System.Data.DataColumn("LEAFLET_SUBFOLDER_COUNT", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLEAFLET_SUBFOLDER_COUNT)
+            Me.columnROW_VERSION = New Global.System.Data.DataColumn("ROW_VERSION", GetType(Byte()), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnROW_VERSION)
+            Me.columnSUBFOLDER_COUNT.AllowDBNull = false
+            Me.columnROW_VERSION.ReadOnly = true
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function NewDMS_CONTROLRow() As DMS_CONTROLRow
+            Return CType(Me.NewRow,DMS_CONTROLRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New DMS_CONTROLRow(builder)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(DMS_CONTROLRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            If (Not (Me.DMS_CONTROLRowChangedEvent) Is Nothing) Then
+                RaiseEvent DMS_CONTROLRowChanged(Me, New DMS_CONTROLRowChangeEvent(CType(e.Row,DMS_CONTROLRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            If (Not (Me.DMS_CONTROLRowChangingEvent) Is Nothing) Then
+                RaiseEvent DMS_CONTROLRowChanging(Me, New DMS_CONTROLRowChangeEvent(CType(e.Row,DMS_CONTROLRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            If (Not (Me.DMS_CONTROLRowDeletedEvent) Is Nothing) Then
+                RaiseEvent DMS_CONTROLRowDeleted(Me, New DMS_CONTROLRowChangeEvent(CType(e.Row,DMS_CONTROLRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            If (Not (Me.DMS_CONTROLRowDeletingEvent) Is Nothing) Then
+                RaiseEvent DMS_CONTROLRowDeleting(Me, New DMS_CONTROLRowChangeEvent(CType(e.Row,DMS_CONTROLRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub RemoveDMS_CONTROLRow(ByVal row As DMS_CONTROLRow)
+            Me.Rows.Remove(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Shared Function GetTypedTableSchema(ByVal xs As Global.System.Xml.Schema.XmlSchemaSet) As Global.System.Xml.Schema.XmlSchemaComplexType
+            Dim type As Global.System.Xml.Schema.XmlSchemaComplexType = New Global.System.Xml.Schema.XmlSchemaComplexType()
+            Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence()
+            Dim ds As MyEVMELIXDataSet = New MyEVMELIXDataSet()
+            Dim any1 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+            any1.Namespace = "http://www.w3.org/2001/XMLSchema"
+            any1.MinOccurs = New Decimal(0)
+            any1.MaxOccurs = Decimal.MaxValue
+            any1.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any1)
+            Dim any2 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+            any2.Namespace = "urn:schemas-microsoft-com:xml-diffgram-v1"
+            any2.MinOccurs = New Decimal(1)
+            any2.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any2)
+            Dim attribute1 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
+            attribute1.Name = "namespace"
+            attribute1.FixedValue = ds.Namespace
+            type.Attributes.Add(attribute1)
+            Dim attribute2 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
+            attribute2.Name = "tableTypeName"
+            attribute2.FixedValue = "DMS_CONTROLDataTable"
+            type.Attributes.Add(attribute2)
+            type.Particle = sequence
+            Dim dsSchema As Global.System.Xml.Schema.XmlSchema = ds.GetSchemaSerializable
+            If xs.Contains(dsSchema.TargetNamespace) Then
+                Dim s1 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+                Dim s2 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+                Try 
+                    Dim schema As Global.System.Xml.Schema.XmlSchema = Nothing
+                    dsSchema.Write(s1)
+                    Dim schemas As Global.System.Collections.IEnumerator = xs.Schemas(dsSchema.TargetNamespace).GetEnumerator
+                    Do While schemas.MoveNext
+                        schema = CType(schemas.Current,Global.System.Xml.Schema.XmlSchema)
+                        s2.SetLength(0)
+                        schema.Write(s2)
+                        If (s1.Length = s2.Length) Then
+                            s1.Position = 0
+                            s2.Position = 0
+                            
+                            Do While ((s1.Position <> s1.Length)  _
+                                        AndAlso (s1.ReadByte = s2.ReadByte))
+                                
+                                
+                            Loop
+                            If (s1.Position = s1.Length) Then
+                                Return type
+                            End If
+                        End If
+                        
+                    Loop
+                Finally
+                    If (Not (s1) Is Nothing) Then
+                        s1.Close
+                    End If
+                    If (Not (s2) Is Nothing) Then
+                        s2.Close
+                    End If
+                End Try
+            End If
+            xs.Add(dsSchema)
+            Return type
+        End Function
+    End Class
+    
+    '''<summary>
+    '''Represents strongly named DataRow class.
+    '''</summary>
+    Partial Public Class DMS_ITEMRow
+        Inherits Global.System.Data.DataRow
+        
+        Private tableDMS_ITEM As DMS_ITEMDataTable
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tableDMS_ITEM = CType(Me.Table,DMS_ITEMDataTable)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property ITEM_ID() As Integer
+            Get
+                Return CType(Me(Me.tableDMS_ITEM.ITEM_IDColumn),Integer)
+            End Get
+            Set
+                Me(Me.tableDMS_ITEM.ITEM_IDColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property FILENAME() As String
+            Get
+                Return CType(Me(Me.tableDMS_ITEM.FILENAMEColumn),String)
+            End Get
+            Set
+                Me(Me.tableDMS_ITEM.FILENAMEColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property SUBFOLDER() As String
+            Get
+                Return CType(Me(Me.tableDMS_ITEM.SUBFOLDERColumn),String)
+            End Get
+            Set
+                Me(Me.tableDMS_ITEM.SUBFOLDERColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property FILEDATE() As Date
+            Get
+                Return CType(Me(Me.tableDMS_ITEM.FILEDATEColumn),Date)
+            End Get
+            Set
+                Me(Me.tableDMS_ITEM.FILEDATEColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property FILESIZE() As Integer
+            Get
+                Return CType(Me(Me.tableDMS_ITEM.FILESIZEColumn),Integer)
+            End Get
+            Set
+                Me(Me.tableDMS_ITEM.FILESIZEColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property GROUP_ID() As Integer
+            Get
+                Return CType(Me(Me.tableDMS_ITEM.GROUP_IDColumn),Integer)
+            End Get
+            Set
+                Me(Me.tableDMS_ITEM.GROUP_IDColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property DOCUMENT_DATE() As Date
+            Get
+                Try 
+                    Return CType(Me(Me.tableDMS_ITEM.DOCUMENT_DATEColumn),Date)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'DOCUMENT_DATE' in table 'DMS_ITEM' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDMS_ITEM.DOCUMENT_DATEColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property DATE_ENTERED() As Date
+            Get
+                Return CType(Me(Me.tableDMS_ITEM.DATE_ENTEREDColumn),Date)
+            End Get
+            Set
+                Me(Me.tableDMS_ITEM.DATE_ENTEREDColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property MD_GUID() As String
+            Get
+                Return CType(Me(Me.tableDMS_ITEM.MD_GUIDColumn),String)
+            End Get
+            Set
+                Me(Me.tableDMS_ITEM.MD_GUIDColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property DELETED() As Boolean
+            Get
+                Return CType(Me(Me.tableDMS_ITEM.DELETEDColumn),Boolean)
+            End Get
+            Set
+                Me(Me.tableDMS_ITEM.DELETEDColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property DMS_ITEM_GUID() As System.Guid
+            Get
+                Return CType(Me(Me.tableDMS_ITEM.DMS_ITEM_GUIDColumn),Global.System.Guid)
+            End Get
+            Set
+                Me(Me.tableDMS_ITEM.DMS_ITEM_GUIDColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property ROW_VERSION() As Byte()
+            Get
+                Try 
+                    Return CType(Me(Me.tableDMS_ITEM.ROW_VERSIONColumn),Byte())
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'ROW_VERSION' in table 'DMS_ITEM' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDMS_ITEM.ROW_VERSIONColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsDOCUMENT_DATENull() As Boolean
+            Return Me.IsNull(Me.tableDMS_ITEM.DOCUMENT_DATEColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetDOCUMENT_DATENull()
+            Me(Me.tableDMS_ITEM.DOCUMENT_DATEColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsROW_VERSIONNull() As Boolean
+            Return Me.IsNull(Me.tableDMS_ITEM.ROW_VERSIONColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetROW_VERSIONNull()
+            Me(Me.tableDMS_ITEM.ROW_VERSIONColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+    End Class
+    
+    '''<summary>
+    '''Represents strongly named DataRow class.
+    '''</summary>
+    Partial Public Class CM_PATIENTRow
+        Inherits Global.System.Data.DataRow
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tableCM_PATIENT = CType(Me.Table,CM_PATIENTDataTable)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property PATIENT_ID() As Integer
+            Get
+                Return CType(Me(Me.tableCM_PATIENT.PATIENT_IDColumn),Integer)
+            End Get
+            Set
+                Me(Me.tableCM_PATIENT.PATIENT_IDColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property UR_NO() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableCM_PATIENT.UR_NOColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'UR_NO' in table 'CM_PATIENT' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableCM_PATIENT.UR_NOColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property EXTERNAL_ID() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableCM_PATIENT.EXTERNAL_IDColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'EXTERNAL_ID' in table 'CM_PATIENT' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableCM_PATIENT.EXTERNAL_IDColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property PAYER_ID() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableCM_PATIENT.PAYER_IDColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'PAYER_ID' in table 'CM_PATIENT' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableCM_PATIENT.PAYER_IDColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property ORIGIN_CODE() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableCM_PATIENT.ORIGIN_CODEColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'ORIGIN_CODE' in table 'CM_PATIENT' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableCM_PATIENT.ORIGIN_CODEColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property TITLE() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableCM_PATIENT.TITLEColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'TITLE' in table 'CM_PATIENT' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableCM_PATIENT.TITLEColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property SALUTATION() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableCM_PATIENT.SALUTATIONColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'SALUTATION' in table 'CM_PATIENT' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableCM_PATIENT.SALUTATIONColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property FIRST_NAME() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableCM_PATIENT.FIRST_NAMEColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'FIRST_NAME' in table 'CM_PATIENT' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableCM_PATIENT.FIRST_NAMEColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property MIDDLE_NAME() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableCM_PATIENT.MIDDLE_NAMEColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'MIDDLE_NAME' in table 'CM_PATIENT' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableCM_PATIENT.MIDDLE_NAMEColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property SURNAME() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableCM_PATIENT.SURNAMEColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'SURNAME' in table 'CM_PATIENT' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableCM_PATIENT.SURNAMEColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property KNOWN_AS() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableCM_PATIENT.KNOWN_ASColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'KNOWN_AS' in table 'CM_PATIENT' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableCM_PATIENT.KNOWN_ASColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property ATSI() As Short
+            Get
+                Return CType(Me(Me.tableCM_PATIENT.ATSIColumn),Short)
+            End Get
+            Set
+                Me(Me.tableCM_PATIENT.ATSIColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property GENDER_CODE() As String
+            Get
+                Return CType(Me(Me.tableCM_PATIENT.GENDER_CODEColumn),String)
+            End Get
+            Set
+                Me(Me.tableCM_PATIENT.GENDER_CODEColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property SEXUALITY_CODE() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableCM_PATIENT.SEXUALITY_CODEColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'SEXUALITY_CODE' in table 'CM_PATIENT' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableCM_PATIENT.SEXUALITY_CODEColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property MEDICARE_INDEX() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableCM_PATIENT.MEDICARE_INDEXColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'MEDICARE_INDEX' in table 'CM_PATIENT' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableCM_PATIENT.MEDICARE_INDEXColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property MEDICARE_EXPIRY_DATE() As Date
+            Get
+                Try 
+                    Return CType(Me(Me.tableCM_PATIENT.MEDICARE_EXPIRY_DATEColumn),Date)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'MEDICARE_EXPIRY_DATE' in table 'CM_PATIENT' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableCM_PATIENT.MEDICARE_EXPIRY_DATEColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property PHARM_CODE_1() As Double
+            Get
+                Try 
+                    Return CType(Me(Me.tableCM_PATIENT.PHARM_CODE_1Column),Double)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'PHARM_CODE_1' in table 'CM_PATIENT' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableCM_PATIENT.PHARM_CODE_1Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property PHARM_CODE_2() As Double
+            Get
+                Try 
+                    Return CType(Me(Me.tableCM_PATIENT.PHARM_CODE_2Column),Double)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'PHARM_CODE_2' in table 'CM_PATIENT' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableCM_PATIENT.PHARM_CODE_2Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property RESEARCH() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableCM_PATIENT.RESEARCHColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'RESEARCH' in table 'CM_PATIENT' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableCM_PATIENT.RESEARCHColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property DATE_HCC() As Date
+            Get
+                Try 
+                    Return CType(Me(Me.tableCM_PATIENT.DATE_HCCColumn),Date)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'DATE_HCC' in table 'CM_PATIENT' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableCM_PATIENT.DATE_HCCColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property STATEMENT_HOLD() As Date
+            Get
+                Try 
+                    Return CType(Me(Me.tableCM_PATIENT.STATEMENT_HOLDColumn),Date)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'STATEMENT_HOLD' in table 'CM_PATIENT' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableCM_PATIENT.STATEMENT_HOLDColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property STAMP_CREATED_USER_ID() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableCM_PATIENT.STAMP_CREATED_USER_IDColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'STAMP_CREATED_USER_ID' in table 'CM_PATIENT' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableCM_PATIENT.STAMP_CREATED_USER_IDColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property STAMP_CREATED_DATETIME() As Date
+            Get
+                Return CType(Me(Me.tableCM_PATIENT.STAMP_CREATED_DATETIMEColumn),Date)
+            End Get
+            Set
+                Me(Me.tableCM_PATIENT.STAMP_CREATED_DATETIMEColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property STAMP_USER_ID() As Integer
+            Get
+                Return CType(Me(Me.tableCM_PATIENT.STAMP_USER_IDColumn),Integer)
+            End Get
+            Set
+                Me(Me.tableCM_PATIENT.STAMP_USER_IDColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property STAMP_ACTION_CODE() As String
+            Get
+                Return CType(Me(Me.tableCM_PATIENT.STAMP_ACTION_CODEColumn),String)
+            End Get
+            Set
+                Me(Me.tableCM_PATIENT.STAMP_ACTION_CODEColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property STAMP_DATETIME() As Date
+            Get
+                Return CType(Me(Me.tableCM_PATIENT.STAMP_DATETIMEColumn),Date)
+            End Get
+            Set
+                Me(Me.tableCM_PATIENT.STAMP_DATETIMEColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property HEAD_OF_FAMILY_ID() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableCM_PATIENT.HEAD_OF_FAMILY_IDColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'HEAD_OF_FAMILY_ID' in table 'CM_PATIENT' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableCM_PATIENT.HEAD_OF_FAMILY_IDColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property RECEIVE_SMS() As Boolean
+            Get
+                Return CType(Me(Me.tableCM_PATIENT.RECEIVE_SMSColumn),Boolean)
+            End Get
+            Set
+                Me(Me.tableCM_PATIENT.RECEIVE_SMSColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property ROW_VERSION() As Byte()
+            Get
+                Try 
+                    Return CType(Me(Me.tableCM_PATIENT.ROW_VERSIONColumn),Byte())
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'ROW_VERSION' in table 'CM_PATIENT' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableCM_PATIENT.ROW_VERSIONColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property DEFAULT_PHONE() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableCM_PATIENT.DEFAULT_PHONEColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'DEFAULT_PHONE' in table 'CM_PATIENT' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableCM_PATIENT.DEFAULT_PHONEColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property PREFERRED_DOCTOR_LOCATION() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableCM_PATIENT.PREFERRED_DOCTOR_LOCATIONColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'PREFERRED_DOCTOR_LOCATION' in table 'CM_PATIENT' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableCM_PATIENT.PREFERRED_DOCTOR_LOCATIONColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property INSURANCE_COMPANY_NAME() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableCM_PATIENT.INSURANCE_COMPANY_NAMEColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'INSURANCE_COMPANY_NAME' in table 'CM_PATIENT' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableCM_PATIENT.INSURANCE_COMPANY_NAMEColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property DispensingFee() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableCM_PATIENT.DispensingFeeColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'DispensingFee' in table 'CM_PATIENT' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableCM_PATIENT.DispensingFeeColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property DefaultIdType() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableCM_PATIENT.DefaultIdTypeColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'DefaultIdType' in table 'CM_PATIENT' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableCM_PATIENT.DefaultIdTypeColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property ePRESCRIBING_TYPE() As Short
+            Get
+                Try 
+                    Return CType(Me(Me.tableCM_PATIENT.ePRESCRIBING_TYPEColumn),Short)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'ePRESCRIBING_TYPE' in table 'CM_PATIENT' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableCM_PATIENT.ePRESCRIBING_TYPEColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property IS_CTG_PBS_REGISTERED() As Boolean
+            Get
+                Try 
+                    Return CType(Me(Me.tableCM_PATIENT.IS_CTG_PBS_REGISTEREDColumn),Boolean)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'IS_CTG_PBS_REGISTERED' in table 'CM_PATIENT' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableCM_PATIENT.IS_CTG_PBS_REGISTEREDColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property PREFERRED_CONTACT() As Short
+            Get
+                Try 
+                    Return CType(Me(Me.tableCM_PATIENT.PREFERRED_CONTACTColumn),Short)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'PREFERRED_CONTACT' in table 'CM_PATIENT' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableCM_PATIENT.PREFERRED_CONTACTColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property ALIASSURNAME() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableCM_PATIENT.ALIASSURNAMEColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'ALIASSURNAME' in table 'CM_PATIENT' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableCM_PATIENT.ALIASSURNAMEColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property ALIASFIRSTNAME() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableCM_PATIENT.ALIASFIRSTNAMEColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'ALIASFIRSTNAME' in table 'CM_PATIENT' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableCM_PATIENT.ALIASFIRSTNAMEColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property PCEHR_UPLOAD_CONSENT() As Boolean
+            Get
+                Return CType(Me(Me.tableCM_PATIENT.PCEHR_UPLOAD_CONSENTColumn),Boolean)
+            End Get
+            Set
+                Me(Me.tableCM_PATIENT.PCEHR_UPLOAD_CONSENTColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property PCEHR_STATUS_ID() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableCM_PATIENT.PCEHR_STATUS_IDColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'PCEHR_STATUS_ID' in table 'CM_PATIENT' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableCM_PATIENT.PCEHR_STATUS_IDColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property PCEHR_STATUS_LAST_CHECKED_DATE() As Date
+            Get
+                Try 
+                    Return CType(Me(Me.tableCM_PATIENT.PCEHR_STATUS_LAST_CHECKED_DATEColumn),Date)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'PCEHR_STATUS_LAST_CHECKED_DATE' in table 'CM_PATIENT' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableCM_PATIENT.PCEHR_STATUS_LAST_CHECKED_DATEColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property COUNTRY_OF_BIRTH_ID2() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableCM_PATIENT.COUNTRY_OF_BIRTH_ID2Column),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'COUNTRY_OF_BIRTH_ID2' in table 'CM_PATIENT' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableCM_PATIENT.COUNTRY_OF_BIRTH_ID2Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property YEAR_ARRIVAL() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableCM_PATIENT.YEAR_ARRIVALColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'YEAR_ARRIVAL' in table 'CM_PATIENT' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableCM_PATIENT.YEAR_ARRIVALColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property INTERPRETER_REQUIRED() As Boolean
+            Get
+                Return CType(Me(Me.tableCM_PATIENT.INTERPRETER_REQUIREDColumn),Boolean)
+            End Get
+            Set
+                Me(Me.tableCM_PATIENT.INTERPRETER_REQUIREDColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property PREFERRED_MAILING_ADDRESS() As String
+            Get
+                Return CType(Me(Me.tableCM_PATIENT.PREFERRED_MAILING_ADDRESSColumn),String)
+            End Get
+            Set
+                Me(Me.tableCM_PATIENT.PREFERRED_MAILING_ADDRESSColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property CM_PATIENT_GUID() As System.Guid
+            Get
+                Return CType(Me(Me.tableCM_PATIENT.CM_PATIENT_GUIDColumn),Global.System.Guid)
+            End Get
+            Set
+                Me(Me.tableCM_PATIENT.CM_PATIENT_GUIDColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property TRANSGENDER() As Boolean
+            Get
+                Return CType(Me(Me.tableCM_PATIENT.TRANSGENDERColumn),Boolean)
+            End Get
+            Set
+                Me(Me.tableCM_PATIENT.TRANSGENDERColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property MEDICARE_GENDER_CODE() As String
+            Get
+                Return CType(Me(Me.tableCM_PATIENT.MEDICARE_GENDER_CODEColumn),String)
+            End Get
+            Set
+                Me(Me.tableCM_PATIENT.MEDICARE_GENDER_CODEColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsUR_NONull() As Boolean
+            Return Me.IsNull(Me.tableCM_PATIENT.UR_NOColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetUR_NONull()
+            Me(Me.tableCM_PATIENT.UR_NOColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsEXTERNAL_IDNull() As Boolean
+            Return Me.IsNull(Me.tableCM_PATIENT.EXTERNAL_IDColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetEXTERNAL_IDNull()
+            Me(Me.tableCM_PATIENT.EXTERNAL_IDColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsPAYER_IDNull() As Boolean
+            Return Me.IsNull(Me.tableCM_PATIENT.PAYER_IDColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetPAYER_IDNull()
+            Me(Me.tableCM_PATIENT.PAYER_IDColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsORIGIN_CODENull() As Boolean
+            Return Me.IsNull(Me.tableCM_PATIENT.ORIGIN_CODEColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetORIGIN_CODENull()
+            Me(Me.tableCM_PATIENT.ORIGIN_CODEColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsTITLENull() As Boolean
+            Return Me.IsNull(Me.tableCM_PATIENT.TITLEColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetTITLENull()
+            Me(Me.tableCM_PATIENT.TITLEColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsSALUTATIONNull() As Boolean
+            Return Me.IsNull(Me.tableCM_PATIENT.SALUTATIONColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetSALUTATIONNull()
+            Me(Me.tableCM_PATIENT.SALUTATIONColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsFIRST_NAMENull() As Boolean
+            Return Me.IsNull(Me.tableCM_PATIENT.FIRST_NAMEColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetFIRST_NAMENull()
+            Me(Me.tableCM_PATIENT.FIRST_NAMEColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsMIDDLE_NAMENull() As Boolean
+            Return Me.IsNull(Me.tableCM_PATIENT.MIDDLE_NAMEColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetMIDDLE_NAMENull()
+            Me(Me.tableCM_PATIENT.MIDDLE_NAMEColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsSURNAMENull() As Boolean
+            Return Me.IsNull(Me.tableCM_PATIENT.SURNAMEColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetSURNAMENull()
+            Me(Me.tableCM_PATIENT.SURNAMEColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsKNOWN_ASNull() As Boolean
+            Return Me.IsNull(Me.tableCM_PATIENT.KNOWN_ASColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetKNOWN_ASNull()
+            Me(Me.tableCM_PATIENT.KNOWN_ASColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsSEXUALITY_CODENull() As Boolean
+            Return Me.IsNull(Me.tableCM_PATIENT.SEXUALITY_CODEColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetSEXUALITY_CODENull()
+            Me(Me.tableCM_PATIENT.SEXUALITY_CODEColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsMARITAL_STATUS_CODENull() As Boolean
+            Return Me.IsNull(Me.tableCM_PATIENT.MARITAL_STATUS_CODEColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetMARITAL_STATUS_CODENull()
+            Me(Me.tableCM_PATIENT.MARITAL_STATUS_CODEColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsOCCUPATION_IDNull() As Boolean
+            Return Me.IsNull(Me.tableCM_PATIENT.OCCUPATION_IDColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetOCCUPATION_IDNull()
+            Me(Me.tableCM_PATIENT.OCCUPATION_IDColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsCOUNTRY_OF_BIRTH_IDNull() As Boolean
+            Return Me.IsNull(Me.tableCM_PATIENT.COUNTRY_OF_BIRTH_IDColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetCOUNTRY_OF_BIRTH_IDNull()
+            Me(Me.tableCM_PATIENT.COUNTRY_OF_BIRTH_IDColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsDOBNull() As Boolean
+            Return Me.IsNull(Me.tableCM_PATIENT.DOBColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetDOBNull()
+            Me(Me.tableCM_PATIENT.DOBColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsDECEASED_DATENull() As Boolean
+            Return Me.IsNull(Me.tableCM_PATIENT.DECEASED_DATEColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetDECEASED_DATENull()
+            Me(Me.tableCM_PATIENT.DECEASED_DATEColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsPHONE_HOMENull() As Boolean
+            Return Me.IsNull(Me.tableCM_PATIENT.PHONE_HOMEColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetPHONE_HOMENull()
+            Me(Me.tableCM_PATIENT.PHONE_HOMEColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsPHONE_WORKNull() As Boolean
+            Return Me.IsNull(Me.tableCM_PATIENT.PHONE_WORKColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetPHONE_WORKNull()
+            Me(Me.tableCM_PATIENT.PHONE_WORKColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsPHONE_MOBILENull() As Boolean
+            Return Me.IsNull(Me.tableCM_PATIENT.PHONE_MOBILEColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetPHONE_MOBILENull()
+            Me(Me.tableCM_PATIENT.PHONE_MOBILEColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsFAXNull() As Boolean
+            Return Me.IsNull(Me.tableCM_PATIENT.FAXColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetFAXNull()
+            Me(Me.tableCM_PATIENT.FAXColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsSTREET_LINE_1Null() As Boolean
+            Return Me.IsNull(Me.tableCM_PATIENT.STREET_LINE_1Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetSTREET_LINE_1Null()
+            Me(Me.tableCM_PATIENT.STREET_LINE_1Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsSTREET_LINE_2Null() As Boolean
+            Return Me.IsNull(Me.tableCM_PATIENT.STREET_LINE_2Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetSTREET_LINE_2Null()
+            Me(Me.tableCM_PATIENT.STREET_LINE_2Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsSTREET_LINE_3Null() As Boolean
+            Return Me.IsNull(Me.tableCM_PATIENT.STREET_LINE_3Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetSTREET_LINE_3Null()
+            Me(Me.tableCM_PATIENT.STREET_LINE_3Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsCITYNull() As Boolean
+            Return Me.IsNull(Me.tableCM_PATIENT.CITYColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetCITYNull()
+            Me(Me.tableCM_PATIENT.CITYColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsPOSTCODENull() As Boolean
+            Return Me.IsNull(Me.tableCM_PATIENT.POSTCODEColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetPOSTCODENull()
+            Me(Me.tableCM_PATIENT.POSTCODEColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsP_STREET_LINE_1Null() As Boolean
+            Return Me.IsNull(Me.tableCM_PATIENT.P_STREET_LINE_1Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetP_STREET_LINE_1Null()
+            Me(Me.tableCM_PATIENT.P_STREET_LINE_1Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsP_STREET_LINE_2Null() As Boolean
+            Return Me.IsNull(Me.tableCM_PATIENT.P_STREET_LINE_2Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetP_STREET_LINE_2Null()
+            Me(Me.tableCM_PATIENT.P_STREET_LINE_2Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsP_STREET_LINE_3Null() As Boolean
+            Return Me.IsNull(Me.tableCM_PATIENT.P_STREET_LINE_3Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetP_STREET_LINE_3Null()
+            Me(Me.tableCM_PATIENT.P_STREET_LINE_3Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsP_CITYNull() As Boolean
+            Return Me.IsNull(Me.tableCM_PATIENT.P_CITYColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetP_CITYNull()
+            Me(Me.tableCM_PATIENT.P_CITYColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsP_POSTCODENull() As Boolean
+            Return Me.IsNull(Me.tableCM_PATIENT.P_POSTCODEColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetP_POSTCODENull()
+            Me(Me.tableCM_PATIENT.P_POSTCODEColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsPREFERRED_DOCTORNull() As Boolean
+            Return Me.IsNull(Me.tableCM_PATIENT.PREFERRED_DOCTORColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetPREFERRED_DOCTORNull()
+            Me(Me.tableCM_PATIENT.PREFERRED_DOCTORColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsCHART_NONull() As Boolean
+            Return Me.IsNull(Me.tableCM_PATIENT.CHART_NOColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetCHART_NONull()
+            Me(Me.tableCM_PATIENT.CHART_NOColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsCHART_NO_PERSONALNull() As Boolean
+            Return Me.IsNull(Me.tableCM_PATIENT.CHART_NO_PERSONALColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetCHART_NO_PERSONALNull()
+            Me(Me.tableCM_PATIENT.CHART_NO_PERSONALColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsCHART_STATUS_CODENull() As Boolean
+            Return Me.IsNull(Me.tableCM_PATIENT.CHART_STATUS_CODEColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetCHART_STATUS_CODENull()
+            Me(Me.tableCM_PATIENT.CHART_STATUS_CODEColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsPENSION_NONull() As Boolean
+            Return Me.IsNull(Me.tableCM_PATIENT.PENSION_NOColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetPENSION_NONull()
+            Me(Me.tableCM_PATIENT.PENSION_NOColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsPENSION_CODENull() As Boolean
+            Return Me.IsNull(Me.tableCM_PATIENT.PENSION_CODEColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetPENSION_CODENull()
+            Me(Me.tableCM_PATIENT.PENSION_CODEColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsPENSION_EXPIRY_DATENull() As Boolean
+            Return Me.IsNull(Me.tableCM_PATIENT.PENSION_EXPIRY_DATEColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetPENSION_EXPIRY_DATENull()
+            Me(Me.tableCM_PATIENT.PENSION_EXPIRY_DATEColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsDVA_NONull() As Boolean
+            Return Me.IsNull(Me.tableCM_PATIENT.DVA_NOColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetDVA_NONull()
+            Me(Me.tableCM_PATIENT.DVA_NOColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsSAFETY_NET_NONull() As Boolean
+            Return Me.IsNull(Me.tableCM_PATIENT.SAFETY_NET_NOColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetSAFETY_NET_NONull()
+            Me(Me.tableCM_PATIENT.SAFETY_NET_NOColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsREFERRING_DOCTORNull() As Boolean
+            Return Me.IsNull(Me.tableCM_PATIENT.REFERRING_DOCTORColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetREFERRING_DOCTORNull()
+            Me(Me.tableCM_PATIENT.REFERRING_DOCTORColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsREFERRING_DATENull() As Boolean
+            Return Me.IsNull(Me.tableCM_PATIENT.REFERRING_DATEColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetREFERRING_DATENull()
+            Me(Me.tableCM_PATIENT.REFERRING_DATEColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsREFERRING_CODENull() As Boolean
+            Return Me.IsNull(Me.tableCM_PATIENT.REFERRING_CODEColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetREFERRING_CODENull()
+            Me(Me.tableCM_PATIENT.REFERRING_CODEColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsINSURANCE_COMPANY_IDNull() As Boolean
+            Return Me.IsNull(Me.tableCM_PATIENT.INSURANCE_COMPANY_IDColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetINSURANCE_COMPANY_IDNull()
+            Me(Me.tableCM_PATIENT.INSURANCE_COMPANY_IDColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsINSURANCE_NONull() As Boolean
+            Return Me.IsNull(Me.tableCM_PATIENT.INSURANCE_NOColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetINSURANCE_NONull()
+            Me(Me.tableCM_PATIENT.INSURANCE_NOColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsINSURANCE_TYPENull() As Boolean
+            Return Me.IsNull(Me.tableCM_PATIENT.INSURANCE_TYPEColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetINSURANCE_TYPENull()
+            Me(Me.tableCM_PATIENT.INSURANCE_TYPEColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsMEDICARE_NONull() As Boolean
+            Return Me.IsNull(Me.tableCM_PATIENT.MEDICARE_NOColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetMEDICARE_NONull()
+            Me(Me.tableCM_PATIENT.MEDICARE_NOColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsMEDICARE_INDEXNull() As Boolean
+            Return Me.IsNull(Me.tableCM_PATIENT.MEDICARE_INDEXColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetMEDICARE_INDEXNull()
+            Me(Me.tableCM_PATIENT.MEDICARE_INDEXColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsMEDICARE_EXPIRY_DATENull() As Boolean
+            Return Me.IsNull(Me.tableCM_PATIENT.MEDICARE_EXPIRY_DATEColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetMEDICARE_EXPIRY_DATENull()
+            Me(Me.tableCM_PATIENT.MEDICARE_EXPIRY_DATEColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsPHARM_CODE_1Null() As Boolean
+            Return Me.IsNull(Me.tableCM_PATIENT.PHARM_CODE_1Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetPHARM_CODE_1Null()
+            Me(Me.tableCM_PATIENT.PHARM_CODE_1Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsPHARM_CODE_2Null() As Boolean
+            Return Me.IsNull(Me.tableCM_PATIENT.PHARM_CODE_2Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetPHARM_CODE_2Null()
+            Me(Me.tableCM_PATIENT.PHARM_CODE_2Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsRESEARCHNull() As Boolean
+            Return Me.IsNull(Me.tableCM_PATIENT.RESEARCHColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetRESEARCHNull()
+            Me(Me.tableCM_PATIENT.RESEARCHColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsDATE_HCCNull() As Boolean
+            Return Me.IsNull(Me.tableCM_PATIENT.DATE_HCCColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetDATE_HCCNull()
+            Me(Me.tableCM_PATIENT.DATE_HCCColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsSTATEMENT_HOLDNull() As Boolean
+            Return Me.IsNull(Me.tableCM_PATIENT.STATEMENT_HOLDColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetSTATEMENT_HOLDNull()
+            Me(Me.tableCM_PATIENT.STATEMENT_HOLDColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsSTAMP_CREATED_USER_IDNull() As Boolean
+            Return Me.IsNull(Me.tableCM_PATIENT.STAMP_CREATED_USER_IDColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetSTAMP_CREATED_USER_IDNull()
+            Me(Me.tableCM_PATIENT.STAMP_CREATED_USER_IDColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsHEAD_OF_FAMILY_IDNull() As Boolean
+            Return Me.IsNull(Me.tableCM_PATIENT.HEAD_OF_FAMILY_IDColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetHEAD_OF_FAMILY_IDNull()
+            Me(Me.tableCM_PATIENT.HEAD_OF_FAMILY_IDColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsROW_VERSIONNull() As Boolean
+            Return Me.IsNull(Me.tableCM_PATIENT.ROW_VERSIONColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetROW_VERSIONNull()
+            Me(Me.tableCM_PATIENT.ROW_VERSIONColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsDEFAULT_PHONENull() As Boolean
+            Return Me.IsNull(Me.tableCM_PATIENT.DEFAULT_PHONEColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetDEFAULT_PHONENull()
+            Me(Me.tableCM_PATIENT.DEFAULT_PHONEColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsPREFERRED_DOCTOR_LOCATIONNull() As Boolean
+            Return Me.IsNull(Me.tableCM_PATIENT.PREFERRED_DOCTOR_LOCATIONColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetPREFERRED_DOCTOR_LOCATIONNull()
+            Me(Me.tableCM_PATIENT.PREFERRED_DOCTOR_LOCATIONColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsINSURANCE_COMPANY_NAMENull() As Boolean
+            Return Me.IsNull(Me.tableCM_PATIENT.INSURANCE_COMPANY_NAMEColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetINSURANCE_COMPANY_NAMENull()
+            Me(Me.tableCM_PATIENT.INSURANCE_COMPANY_NAMEColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsDispensingFeeNull() As Boolean
+            Return Me.IsNull(Me.tableCM_PATIENT.DispensingFeeColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetDispensingFeeNull()
+            Me(Me.tableCM_PATIENT.DispensingFeeColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsDefaultIdTypeNull() As Boolean
+            Return Me.IsNull(Me.tableCM_PATIENT.DefaultIdTypeColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetDefaultIdTypeNull()
+            Me(Me.tableCM_PATIENT.DefaultIdTypeColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsePRESCRIBING_TYPENull() As Boolean
+            Return Me.IsNull(Me.tableCM_PATIENT.ePRESCRIBING_TYPEColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetePRESCRIBING_TYPENull()
+            Me(Me.tableCM_PATIENT.ePRESCRIBING_TYPEColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsIS_CTG_PBS_REGISTEREDNull() As Boolean
+            Return Me.IsNull(Me.tableCM_PATIENT.IS_CTG_PBS_REGISTEREDColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetIS_CTG_PBS_REGISTEREDNull()
+            Me(Me.tableCM_PATIENT.IS_CTG_PBS_REGISTEREDColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsPREFERRED_CONTACTNull() As Boolean
+            Return Me.IsNull(Me.tableCM_PATIENT.PREFERRED_CONTACTColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetPREFERRED_CONTACTNull()
+            Me(Me.tableCM_PATIENT.PREFERRED_CONTACTColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsALIASSURNAMENull() As Boolean
+            Return Me.IsNull(Me.tableCM_PATIENT.ALIASSURNAMEColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetALIASSURNAMENull()
+            Me(Me.tableCM_PATIENT.ALIASSURNAMEColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsALIASFIRSTNAMENull() As Boolean
+            Return Me.IsNull(Me.tableCM_PATIENT.ALIASFIRSTNAMEColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetALIASFIRSTNAMENull()
+            Me(Me.tableCM_PATIENT.ALIASFIRSTNAMEColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsPCEHR_STATUS_IDNull() As Boolean
+            Return Me.IsNull(Me.tableCM_PATIENT.PCEHR_STATUS_IDColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetPCEHR_STATUS_IDNull()
+            Me(Me.tableCM_PATIENT.PCEHR_STATUS_IDColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsPCEHR_STATUS_LAST_CHECKED_DATENull() As Boolean
+            Return Me.IsNull(Me.tableCM_PATIENT.PCEHR_STATUS_LAST_CHECKED_DATEColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetPCEHR_STATUS_LAST_CHECKED_DATENull()
+            Me(Me.tableCM_PATIENT.PCEHR_STATUS_LAST_CHECKED_DATEColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsCOUNTRY_OF_BIRTH_ID2Null() As Boolean
+            Return Me.IsNull(Me.tableCM_PATIENT.COUNTRY_OF_BIRTH_ID2Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetCOUNTRY_OF_BIRTH_ID2Null()
+            Me(Me.tableCM_PATIENT.COUNTRY_OF_BIRTH_ID2Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsYEAR_ARRIVALNull() As Boolean
+            Return Me.IsNull(Me.tableCM_PATIENT.YEAR_ARRIVALColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetYEAR_ARRIVALNull()
+            Me(Me.tableCM_PATIENT.YEAR_ARRIVALColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+    End Class
+    
+    '''<summary>
+    '''Represents strongly named DataRow class.
+    '''</summary>
+    Partial Public Class DMS_MDRow
+        Inherits Global.System.Data.DataRow
+        
+        Private tableDMS_MD As DMS_MDDataTable
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tableDMS_MD = CType(Me.Table,DMS_MDDataTable)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property ITEM_ID() As Integer
+            Get
+                Return CType(Me(Me.tableDMS_MD.ITEM_IDColumn),Integer)
+            End Get
+            Set
+                Me(Me.tableDMS_MD.ITEM_IDColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property PATIENT_ID() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableDMS_MD.PATIENT_IDColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'PATIENT_ID' in table 'DMS_MD' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDMS_MD.PATIENT_IDColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property PATIENT_NAME() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableDMS_MD.PATIENT_NAMEColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'PATIENT_NAME' in table 'DMS_MD' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDMS_MD.PATIENT_NAMEColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property TO_RESOURCE_ID() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableDMS_MD.TO_RESOURCE_IDColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'TO_RESOURCE_ID' in table 'DMS_MD' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDMS_MD.TO_RESOURCE_IDColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property TO_RESOURCE_NAME() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableDMS_MD.TO_RESOURCE_NAMEColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'TO_RESOURCE_NAME' in table 'DMS_MD' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDMS_MD.TO_RESOURCE_NAMEColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property FROM_RESOURCE_ID() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableDMS_MD.FROM_RESOURCE_IDColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'FROM_RESOURCE_ID' in table 'DMS_MD' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDMS_MD.FROM_RESOURCE_IDColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property FROM_RESOURCE_NAME() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableDMS_MD.FROM_RESOURCE_NAMEColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'FROM_RESOURCE_NAME' in table 'DMS_MD' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDMS_MD.FROM_RESOURCE_NAMEColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property TYPE() As String
+            Get
+                Return CType(Me(Me.tableDMS_MD.TYPEColumn),String)
+            End Get
+            Set
+                Me(Me.tableDMS_MD.TYPEColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property SUBJECT() As String
+            Get
+                Return CType(Me(Me.tableDMS_MD.SUBJECTColumn),String)
+            End Get
+            Set
+                Me(Me.tableDMS_MD.SUBJECTColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property DESCRIPTION() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableDMS_MD.DESCRIPTIONColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'DESCRIPTION' in table 'DMS_MD' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDMS_MD.DESCRIPTIONColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property LOCATION_ID() As Integer
+            Get
+                Return CType(Me(Me.tableDMS_MD.LOCATION_IDColumn),Integer)
+            End Get
+            Set
+                Me(Me.tableDMS_MD.LOCATION_IDColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property HOLDING_LOCATION_ID() As Integer
+            Get
+                Return CType(Me(Me.tableDMS_MD.HOLDING_LOCATION_IDColumn),Integer)
+            End Get
+            Set
+                Me(Me.tableDMS_MD.HOLDING_LOCATION_IDColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property SETTINGS() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableDMS_MD.SETTINGSColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'SETTINGS' in table 'DMS_MD' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDMS_MD.SETTINGSColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property INPUT_SOURCE_ID() As Integer
+            Get
+                Return CType(Me(Me.tableDMS_MD.INPUT_SOURCE_IDColumn),Integer)
+            End Get
+            Set
+                Me(Me.tableDMS_MD.INPUT_SOURCE_IDColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property USERNAME() As String
+            Get
+                Return CType(Me(Me.tableDMS_MD.USERNAMEColumn),String)
+            End Get
+            Set
+                Me(Me.tableDMS_MD.USERNAMEColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property STAMP_USER_ID() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableDMS_MD.STAMP_USER_IDColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'STAMP_USER_ID' in table 'DMS_MD' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDMS_MD.STAMP_USER_IDColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property DMS_MD_GUID() As System.Guid
+            Get
+                Return CType(Me(Me.tableDMS_MD.DMS_MD_GUIDColumn),Global.System.Guid)
+            End Get
+            Set
+                Me(Me.tableDMS_MD.DMS_MD_GUIDColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property ROW_VERSION() As Byte()
+            Get
+                Try 
+                    Return CType(Me(Me.tableDMS_MD.ROW_VERSIONColumn),Byte())
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'ROW_VERSION' in table 'DMS_MD' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDMS_MD.ROW_VERSIONColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsPATIENT_IDNull() As Boolean
+            Return Me.IsNull(Me.tableDMS_MD.PATIENT_IDColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetPATIENT_IDNull()
+            Me(Me.tableDMS_MD.PATIENT_IDColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsPATIENT_NAMENull() As Boolean
+            Return Me.IsNull(Me.tableDMS_MD.PATIENT_NAMEColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetPATIENT_NAMENull()
+            Me(Me.tableDMS_MD.PATIENT_NAMEColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsTO_RESOURCE_IDNull() As Boolean
+            Return Me.IsNull(Me.tableDMS_MD.TO_RESOURCE_IDColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetTO_RESOURCE_IDNull()
+            Me(Me.tableDMS_MD.TO_RESOURCE_IDColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsTO_RESOURCE_NAMENull() As Boolean
+            Return Me.IsNull(Me.tableDMS_MD.TO_RESOURCE_NAMEColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetTO_RESOURCE_NAMENull()
+            Me(Me.tableDMS_MD.TO_RESOURCE_NAMEColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsFROM_RESOURCE_IDNull() As Boolean
+            Return Me.IsNull(Me.tableDMS_MD.FROM_RESOURCE_IDColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetFROM_RESOURCE_IDNull()
+            Me(Me.tableDMS_MD.FROM_RESOURCE_IDColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsFROM_RESOURCE_NAMENull() As Boolean
+            Return Me.IsNull(Me.tableDMS_MD.FROM_RESOURCE_NAMEColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetFROM_RESOURCE_NAMENull()
+            Me(Me.tableDMS_MD.FROM_RESOURCE_NAMEColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsDESCRIPTIONNull() As Boolean
+            Return Me.IsNull(Me.tableDMS_MD.DESCRIPTIONColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetDESCRIPTIONNull()
+            Me(Me.tableDMS_MD.DESCRIPTIONColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsSETTINGSNull() As Boolean
+            Return Me.IsNull(Me.tableDMS_MD.SETTINGSColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetSETTINGSNull()
+            Me(Me.tableDMS_MD.SETTINGSColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsSTAMP_USER_IDNull() As Boolean
+            Return Me.IsNull(Me.tableDMS_MD.STAMP_USER_IDColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetSTAMP_USER_IDNull()
+            Me(Me.tableDMS_MD.STAMP_USER_IDColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsROW_VERSIONNull() As Boolean
+            Return Me.IsNull(Me.tableDMS_MD.ROW_VERSIONColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetROW_VERSIONNull()
+            Me(Me.tableDMS_MD.ROW_VERSIONColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+    End Class
+    
+    '''<summary>
+    '''Represents strongly named DataRow class.
+    '''</summary>
+    Partial Public Class MD_DOCUMENTRow
+        Inherits Global.System.Data.DataRow
+        
+        Private tableMD_DOCUMENT As MD_DOCUMENTDataTable
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tableMD_DOCUMENT = CType(Me.Table,MD_DOCUMENTDataTable)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property DOCUMENT_ID() As Integer
+            Get
+                Return CType(Me(Me.tableMD_DOCUMENT.DOCUMENT_IDColumn),Integer)
+            End Get
+            Set
+                Me(Me.tableMD_DOCUMENT.DOCUMENT_IDColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property PATHOLOGY_ID() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableMD_DOCUMENT.PATHOLOGY_IDColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'PATHOLOGY_ID' in table 'MD_DOCUMENT' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableMD_DOCUMENT.PATHOLOGY_IDColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property DMS_MD_GUID() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableMD_DOCUMENT.DMS_MD_GUIDColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'DMS_MD_GUID' in table 'MD_DOCUMENT' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableMD_DOCUMENT.DMS_MD_GUIDColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property DOCUMENT_TRAY() As Integer
+            Get
+                Return CType(Me(Me.tableMD_DOCUMENT.DOCUMENT_TRAYColumn),Integer)
+            End Get
+            Set
+                Me(Me.tableMD_DOCUMENT.DOCUMENT_TRAYColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property CATEGORY() As Integer
+            Get
+                Return CType(Me(Me.tableMD_DOCUMENT.CATEGORYColumn),Integer)
+            End Get
+            Set
+                Me(Me.tableMD_DOCUMENT.CATEGORYColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property DOCUMENT_TYPE() As String
+            Get
+                Return CType(Me(Me.tableMD_DOCUMENT.DOCUMENT_TYPEColumn),String)
+            End Get
+            Set
+                Me(Me.tableMD_DOCUMENT.DOCUMENT_TYPEColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property DOCUMENT_DATETIME() As Date
+            Get
+                Try 
+                    Return CType(Me(Me.tableMD_DOCUMENT.DOCUMENT_DATETIMEColumn),Date)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'DOCUMENT_DATETIME' in table 'MD_DOCUMENT' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableMD_DOCUMENT.DOCUMENT_DATETIMEColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property SUBJECT() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableMD_DOCUMENT.SUBJECTColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'SUBJECT' in table 'MD_DOCUMENT' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableMD_DOCUMENT.SUBJECTColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property DESCRIPTION() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableMD_DOCUMENT.DESCRIPTIONColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'DESCRIPTION' in table 'MD_DOCUMENT' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableMD_DOCUMENT.DESCRIPTIONColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property COMMENT() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableMD_DOCUMENT.COMMENTColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'COMMENT' in table 'MD_DOCUMENT' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableMD_DOCUMENT.COMMENTColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property DOCUMENT_FROM() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableMD_DOCUMENT.DOCUMENT_FROMColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'DOCUMENT_FROM' in table 'MD_DOCUMENT' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableMD_DOCUMENT.DOCUMENT_FROMColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property DOCUMENT_FROM_ID() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableMD_DOCUMENT.DOCUMENT_FROM_IDColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'DOCUMENT_FROM_ID' in table 'MD_DOCUMENT' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableMD_DOCUMENT.DOCUMENT_FROM_IDColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property DOCUMENT_TO() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableMD_DOCUMENT.DOCUMENT_TOColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'DOCUMENT_TO' in table 'MD_DOCUMENT' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableMD_DOCUMENT.DOCUMENT_TOColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property DOCUMENT_TO_ID() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableMD_DOCUMENT.DOCUMENT_TO_IDColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'DOCUMENT_TO_ID' in table 'MD_DOCUMENT' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableMD_DOCUMENT.DOCUMENT_TO_IDColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property PATIENT_ID() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableMD_DOCUMENT.PATIENT_IDColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'PATIENT_ID' in table 'MD_DOCUMENT' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableMD_DOCUMENT.PATIENT_IDColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property RESOURCE_ID() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableMD_DOCUMENT.RESOURCE_IDColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'RESOURCE_ID' in table 'MD_DOCUMENT' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableMD_DOCUMENT.RESOURCE_IDColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property DOC_SETTINGS() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableMD_DOCUMENT.DOC_SETTINGSColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'DOC_SETTINGS' in table 'MD_DOCUMENT' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableMD_DOCUMENT.DOC_SETTINGSColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property INCOMING_SOURCE() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableMD_DOCUMENT.INCOMING_SOURCEColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'INCOMING_SOURCE' in table 'MD_DOCUMENT' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableMD_DOCUMENT.INCOMING_SOURCEColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NOTIFIED_DATE() As Date
+            Get
+                Try 
+                    Return CType(Me(Me.tableMD_DOCUMENT.NOTIFIED_DATEColumn),Date)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'NOTIFIED_DATE' in table 'MD_DOCUMENT' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableMD_DOCUMENT.NOTIFIED_DATEColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NOTIFIED_BY_NAME() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableMD_DOCUMENT.NOTIFIED_BY_NAMEColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'NOTIFIED_BY_NAME' in table 'MD_DOCUMENT' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableMD_DOCUMENT.NOTIFIED_BY_NAMEColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NOTIFIED_BY_ID() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableMD_DOCUMENT.NOTIFIED_BY_IDColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'NOTIFIED_BY_ID' in table 'MD_DOCUMENT' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableMD_DOCUMENT.NOTIFIED_BY_IDColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NOTATION() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableMD_DOCUMENT.NOTATIONColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'NOTATION' in table 'MD_DOCUMENT' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableMD_DOCUMENT.NOTATIONColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property CHECKED() As Boolean
+            Get
+                Try 
+                    Return CType(Me(Me.tableMD_DOCUMENT.CHECKEDColumn),Boolean)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'CHECKED' in table 'MD_DOCUMENT' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableMD_DOCUMENT.CHECKEDColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property CHECKED_BY_NAME() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableMD_DOCUMENT.CHECKED_BY_NAMEColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'CHECKED_BY_NAME' in table 'MD_DOCUMENT' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableMD_DOCUMENT.CHECKED_BY_NAMEColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property CHECKED_BY_ID() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableMD_DOCUMENT.CHECKED_BY_IDColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'CHECKED_BY_ID' in table 'MD_DOCUMENT' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableMD_DOCUMENT.CHECKED_BY_IDColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property CHECKED_DATE() As Date
+            Get
+                Try 
+                    Return CType(Me(Me.tableMD_DOCUMENT.CHECKED_DATEColumn),Date)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'CHECKED_DATE' in table 'MD_DOCUMENT' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableMD_DOCUMENT.CHECKED_DATEColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property LINKED_REQUEST_ID() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableMD_DOCUMENT.LINKED_REQUEST_IDColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'LINKED_REQUEST_ID' in table 'MD_DOCUMENT' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableMD_DOCUMENT.LINKED_REQUEST_IDColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property PRINTED() As Boolean
+            Get
+                Try 
+                    Return CType(Me(Me.tableMD_DOCUMENT.PRINTEDColumn),Boolean)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'PRINTED' in table 'MD_DOCUMENT' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableMD_DOCUMENT.PRINTEDColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property DELETED_DATE() As Date
+            Get
+                Try 
+                    Return CType(Me(Me.tableMD_DOCUMENT.DELETED_DATEColumn),Date)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'DELETED_DATE' in table 'MD_DOCUMENT' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableMD_DOCUMENT.DELETED_DATEColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property STAMP_CREATED_DATE() As Date
+            Get
+                Return CType(Me(Me.tableMD_DOCUMENT.STAMP_CREATED_DATEColumn),Date)
+            End Get
+            Set
+                Me(Me.tableMD_DOCUMENT.STAMP_CREATED_DATEColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property STAMP_USER_ID() As Integer
+            Get
+                Return CType(Me(Me.tableMD_DOCUMENT.STAMP_USER_IDColumn),Integer)
+            End Get
+            Set
+                Me(Me.tableMD_DOCUMENT.STAMP_USER_IDColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property STAMP_ACTION_CODE() As String
+            Get
+                Return CType(Me(Me.tableMD_DOCUMENT.STAMP_ACTION_CODEColumn),String)
+            End Get
+            Set
+                Me(Me.tableMD_DOCUMENT.STAMP_ACTION_CODEColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property STAMP_DATETIME() As Date
+            Get
+                Return CType(Me(Me.tableMD_DOCUMENT.STAMP_DATETIMEColumn),Date)
+            End Get
+            Set
+                Me(Me.tableMD_DOCUMENT.STAMP_DATETIMEColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property ROW_VERSION() As Byte()
+            Get
+                Try 
+                    Return CType(Me(Me.tableMD_DOCUMENT.ROW_VERSIONColumn),Byte())
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'ROW_VERSION' in table 'MD_DOCUMENT' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableMD_DOCUMENT.ROW_VERSIONColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property HOLDING_BAY() As Boolean
+            Get
+                Return CType(Me(Me.tableMD_DOCUMENT.HOLDING_BAYColumn),Boolean)
+            End Get
+            Set
+                Me(Me.tableMD_DOCUMENT.HOLDING_BAYColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property MD_DOCUMENT_GUID() As System.Guid
+            Get
+                Return CType(Me(Me.tableMD_DOCUMENT.MD_DOCUMENT_GUIDColumn),Global.System.Guid)
+            End Get
+            Set
+                Me(Me.tableMD_DOCUMENT.MD_DOCUMENT_GUIDColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property DMS_ITEM_ID() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableMD_DOCUMENT.DMS_ITEM_IDColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'DMS_ITEM_ID' in table 'MD_DOCUMENT' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableMD_DOCUMENT.DMS_ITEM_IDColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsPATHOLOGY_IDNull() As Boolean
+            Return Me.IsNull(Me.tableMD_DOCUMENT.PATHOLOGY_IDColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetPATHOLOGY_IDNull()
+            Me(Me.tableMD_DOCUMENT.PATHOLOGY_IDColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsDMS_MD_GUIDNull() As Boolean
+            Return Me.IsNull(Me.tableMD_DOCUMENT.DMS_MD_GUIDColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetDMS_MD_GUIDNull()
+            Me(Me.tableMD_DOCUMENT.DMS_MD_GUIDColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsDOCUMENT_DATETIMENull() As Boolean
+            Return Me.IsNull(Me.tableMD_DOCUMENT.DOCUMENT_DATETIMEColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetDOCUMENT_DATETIMENull()
+            Me(Me.tableMD_DOCUMENT.DOCUMENT_DATETIMEColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsSUBJECTNull() As Boolean
+            Return Me.IsNull(Me.tableMD_DOCUMENT.SUBJECTColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetSUBJECTNull()
+            Me(Me.tableMD_DOCUMENT.SUBJECTColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsDESCRIPTIONNull() As Boolean
+            Return Me.IsNull(Me.tableMD_DOCUMENT.DESCRIPTIONColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetDESCRIPTIONNull()
+            Me(Me.tableMD_DOCUMENT.DESCRIPTIONColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsCOMMENTNull() As Boolean
+            Return Me.IsNull(Me.tableMD_DOCUMENT.COMMENTColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetCOMMENTNull()
+            Me(Me.tableMD_DOCUMENT.COMMENTColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsDOCUMENT_FROMNull() As Boolean
+            Return Me.IsNull(Me.tableMD_DOCUMENT.DOCUMENT_FROMColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetDOCUMENT_FROMNull()
+            Me(Me.tableMD_DOCUMENT.DOCUMENT_FROMColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsDOCUMENT_FROM_IDNull() As Boolean
+            Return Me.IsNull(Me.tableMD_DOCUMENT.DOCUMENT_FROM_IDColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetDOCUMENT_FROM_IDNull()
+            Me(Me.tableMD_DOCUMENT.DOCUMENT_FROM_IDColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsDOCUMENT_TONull() As Boolean
+            Return Me.IsNull(Me.tableMD_DOCUMENT.DOCUMENT_TOColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetDOCUMENT_TONull()
+            Me(Me.tableMD_DOCUMENT.DOCUMENT_TOColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsDOCUMENT_TO_IDNull() As Boolean
+            Return Me.IsNull(Me.tableMD_DOCUMENT.DOCUMENT_TO_IDColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetDOCUMENT_TO_IDNull()
+            Me(Me.tableMD_DOCUMENT.DOCUMENT_TO_IDColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsPATIENT_IDNull() As Boolean
+            Return Me.IsNull(Me.tableMD_DOCUMENT.PATIENT_IDColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetPATIENT_IDNull()
+            Me(Me.tableMD_DOCUMENT.PATIENT_IDColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsRESOURCE_IDNull() As Boolean
+            Return Me.IsNull(Me.tableMD_DOCUMENT.RESOURCE_IDColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetRESOURCE_IDNull()
+            Me(Me.tableMD_DOCUMENT.RESOURCE_IDColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsDOC_SETTINGSNull() As Boolean
+            Return Me.IsNull(Me.tableMD_DOCUMENT.DOC_SETTINGSColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetDOC_SETTINGSNull()
+            Me(Me.tableMD_DOCUMENT.DOC_SETTINGSColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsINCOMING_SOURCENull() As Boolean
+            Return Me.IsNull(Me.tableMD_DOCUMENT.INCOMING_SOURCEColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetINCOMING_SOURCENull()
+            Me(Me.tableMD_DOCUMENT.INCOMING_SOURCEColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsNOTIFIED_DATENull() As Boolean
+            Return Me.IsNull(Me.tableMD_DOCUMENT.NOTIFIED_DATEColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetNOTIFIED_DATENull()
+            Me(Me.tableMD_DOCUMENT.NOTIFIED_DATEColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsNOTIFIED_BY_NAMENull() As Boolean
+            Return Me.IsNull(Me.tableMD_DOCUMENT.NOTIFIED_BY_NAMEColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetNOTIFIED_BY_NAMENull()
+            Me(Me.tableMD_DOCUMENT.NOTIFIED_BY_NAMEColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsNOTIFIED_BY_IDNull() As Boolean
+            Return Me.IsNull(Me.tableMD_DOCUMENT.NOTIFIED_BY_IDColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetNOTIFIED_BY_IDNull()
+            Me(Me.tableMD_DOCUMENT.NOTIFIED_BY_IDColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsNOTATIONNull() As Boolean
+            Return Me.IsNull(Me.tableMD_DOCUMENT.NOTATIONColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetNOTATIONNull()
+            Me(Me.tableMD_DOCUMENT.NOTATIONColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsCHECKEDNull() As Boolean
+            Return Me.IsNull(Me.tableMD_DOCUMENT.CHECKEDColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetCHECKEDNull()
+            Me(Me.tableMD_DOCUMENT.CHECKEDColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsCHECKED_BY_NAMENull() As Boolean
+            Return Me.IsNull(Me.tableMD_DOCUMENT.CHECKED_BY_NAMEColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetCHECKED_BY_NAMENull()
+            Me(Me.tableMD_DOCUMENT.CHECKED_BY_NAMEColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsCHECKED_BY_IDNull() As Boolean
+            Return Me.IsNull(Me.tableMD_DOCUMENT.CHECKED_BY_IDColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetCHECKED_BY_IDNull()
+            Me(Me.tableMD_DOCUMENT.CHECKED_BY_IDColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsCHECKED_DATENull() As Boolean
+            Return Me.IsNull(Me.tableMD_DOCUMENT.CHECKED_DATEColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetCHECKED_DATENull()
+            Me(Me.tableMD_DOCUMENT.CHECKED_DATEColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsLINKED_REQUEST_IDNull() As Boolean
+            Return Me.IsNull(Me.tableMD_DOCUMENT.LINKED_REQUEST_IDColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetLINKED_REQUEST_IDNull()
+            Me(Me.tableMD_DOCUMENT.LINKED_REQUEST_IDColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsPRINTEDNull() As Boolean
+            Return Me.IsNull(Me.tableMD_DOCUMENT.PRINTEDColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetPRINTEDNull()
+            Me(Me.tableMD_DOCUMENT.PRINTEDColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsDELETED_DATENull() As Boolean
+            Return Me.IsNull(Me.tableMD_DOCUMENT.DELETED_DATEColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetDELETED_DATENull()
+            Me(Me.tableMD_DOCUMENT.DELETED_DATEColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsROW_VERSIONNull() As Boolean
+            Return Me.IsNull(Me.tableMD_DOCUMENT.ROW_VERSIONColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetROW_VERSIONNull()
+            Me(Me.tableMD_DOCUMENT.ROW_VERSIONColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsDMS_ITEM_IDNull() As Boolean
+            Return Me.IsNull(Me.tableMD_DOCUMENT.DMS_ITEM_IDColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetDMS_ITEM_IDNull()
+            Me(Me.tableMD_DOCUMENT.DMS_ITEM_IDColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+    End Class
+    
+    '''<summary>
+    '''Represents strongly named DataRow class.
+    '''</summary>
+    Partial Public Class DMS_CONTROLRow
+        Inherits Global.System.Data.DataRow
+        
+        Private tableDMS_CONTROL As DMS_CONTROLDataTable
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tableDMS_CONTROL = CType(Me.Table,DMS_CONTROLDataTable)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property SUBFOLDER_COUNT() As Integer
+            Get
+                Return CType(Me(Me.tableDMS_CONTROL.SUBFOLDER_COUNTColumn),Integer)
+            End Get
+            Set
+                Me(Me.tableDMS_CONTROL.SUBFOLDER_COUNTColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property LEAFLET_SUBFOLDER_COUNT() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableDMS_CONTROL.LEAFLET_SUBFOLDER_COUNTColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'LEAFLET_SUBFOLDER_COUNT' in table 'DMS_CONTROL' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDMS_CONTROL.LEAFLET_SUBFOLDER_COUNTColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property ROW_VERSION() As Byte()
+            Get
+                Try 
+                    Return CType(Me(Me.tableDMS_CONTROL.ROW_VERSIONColumn),Byte())
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'ROW_VERSION' in table 'DMS_CONTROL' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDMS_CONTROL.ROW_VERSIONColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsLEAFLET_SUBFOLDER_COUNTNull() As Boolean
+            Return Me.IsNull(Me.tableDMS_CONTROL.LEAFLET_SUBFOLDER_COUNTColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetLEAFLET_SUBFOLDER_COUNTNull()
+            Me(Me.tableDMS_CONTROL.LEAFLET_SUBFOLDER_COUNTColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsROW_VERSIONNull() As Boolean
+            Return Me.IsNull(Me.tableDMS_CONTROL.ROW_VERSIONColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetROW_VERSIONNull()
+            Me(Me.tableDMS_CONTROL.ROW_VERSIONColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+    End Class
+    
+    '''<summary>
+    '''Row event argument class
+    '''</summary>
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Class DMS_ITEMRowChangeEvent
+        Inherits Global.System.EventArgs
+        
+        Private eventRow As DMS_ITEMRow
+        
+        Private eventAction As Global.System.Data.DataRowAction
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub New(ByVal row As DMS_ITEMRow, ByVal action As Global.System.Data.DataRowAction)
+            MyBase.New
+            Me.eventRow = row
+            Me.eventAction = action
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Row() As DMS_ITEMRow
+            Get
+                Return Me.eventRow
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
+            Get
+                Return Me.eventAction
+            End Get
+        End Property
+    End Class
+    
+    '''<summary>
+    '''Row event argument class
+    '''</summary>
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Class CM_PATIENTRowChangeEvent
+        Inherits Global.System.EventArgs
+        
+        Private eventRow As CM_PATIENTRow
+        
+        Private eventAction As Global.System.Data.DataRowAction
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub New(ByVal row As CM_PATIENTRow, ByVal action As Global.System.Data.DataRowAction)
+            MyBase.New
+            Me.eventRow = row
+            Me.eventAction = action
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Row() As CM_PATIENTRow
+            Get
+                Return Me.eventRow
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
+            Get
+                Return Me.eventAction
+            End Get
+        End Property
+    End Class
+    
+    '''<summary>
+    '''Row event argument class
+    '''</summary>
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Class DMS_MDRowChangeEvent
+        Inherits Global.System.EventArgs
+        
+        Private eventRow As DMS_MDRow
+        
+        Private eventAction As Global.System.Data.DataRowAction
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub New(ByVal row As DMS_MDRow, ByVal action As Global.System.Data.DataRowAction)
+            MyBase.New
+            Me.eventRow = row
+            Me.eventAction = action
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Row() As DMS_MDRow
+            Get
+                Return Me.eventRow
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
+            Get
+                Return Me.eventAction
+            End Get
+        End Property
+    End Class
+    
+    '''<summary>
+    '''Row event argument class
+    '''</summary>
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Class MD_DOCUMENTRowChangeEvent
+        Inherits Global.System.EventArgs
+        
+        Private eventRow As MD_DOCUMENTRow
+        
+        Private eventAction As Global.System.Data.DataRowAction
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub New(ByVal row As MD_DOCUMENTRow, ByVal action As Global.System.Data.DataRowAction)
+            MyBase.New
+            Me.eventRow = row
+            Me.eventAction = action
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Row() As MD_DOCUMENTRow
+            Get
+                Return Me.eventRow
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
+            Get
+                Return Me.eventAction
+            End Get
+        End Property
+    End Class
+    
+    '''<summary>
+    '''Row event argument class
+    '''</summary>
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Class DMS_CONTROLRowChangeEvent
+        Inherits Global.System.EventArgs
+        
+        Private eventRow As DMS_CONTROLRow
+        
+        Private eventAction As Global.System.Data.DataRowAction
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub New(ByVal row As DMS_CONTROLRow, ByVal action As Global.System.Data.DataRowAction)
+            MyBase.New
+            Me.eventRow = row
+            Me.eventAction = action
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Row() As DMS_CONTROLRow
+            Get
+                Return Me.eventRow
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
+            Get
+                Return Me.eventAction
+            End Get
+        End Property
     End Class
     
 End Class

@@ -1,5 +1,3 @@
-Imports SharedLibrary
-
 Public Class frmLicenceDetails
 
     Private Sub OK_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK_Button.Click
@@ -18,7 +16,7 @@ Public Class frmLicenceDetails
             ' The logon uses the stored licence number, while the registration uses the code typed
             ' into the boxes.
             Select Case LicWebMan.webRegisterLogon(LicMan.LicenceNumber)
-                Case LicWebManager.LicWebRegisterResponse.Ok
+                Case LicWebManager.LicWebCheckResponse.Ok
 
                     Select Case LicWebMan.webRegisterLicence(CStr(txt1.Text + txt2.Text + txt3.Text + txt4.Text + txt5.Text))
                         Case LicWebManager.LicWebRegisterResponse.Ok
@@ -29,17 +27,17 @@ Public Class frmLicenceDetails
                             ' runs.
                             Me.Close()
 
-                        Case LicWebManager.LicWebRegisterResponse.MaxReinstallReached
+                        Case LicWebManager.LicWebRegisterResponse.ReinstallExceeded
                             MsgBox("The number of reinstalls completed exceeds the allowance for this product")
-                        Case LicWebManager.LicWebRegisterResponse.LicenseNumberRejected
+                        Case LicWebManager.LicWebRegisterResponse.InvalidLicence
                             MsgBox("This licence number is rejected by the server")
-                        Case LicWebManager.LicWebRegisterResponse.connectionError
+                        Case LicWebManager.LicWebRegisterResponse.NoValidResponse
                             MsgBox("No valid responce from the server. Internet must be down. Can not continue.")
                     End Select
 
-                Case LicWebManager.LicWebRegisterResponse.UserRejected
+                Case LicWebManager.LicWebCheckResponse.NotAllowed
                     MsgBox("This user is rejected by the licencing server")
-                Case LicWebManager.LicWebRegisterResponse.connectionError
+                Case LicWebManager.LicWebCheckResponse.NoValidResponse
                     MsgBox("Can not get a valid responce from the licencing server. Can not continue.")
 
             End Select
@@ -70,7 +68,7 @@ Public Class frmLicenceDetails
         txt3.Text = Licence.Substring(8, 4).Trim
         txt4.Text = Licence.Substring(12, 4).Trim
         txt5.Text = Licence.Substring(16, 4).Trim
-        txtEmail.Text = SharedLibrary.LicManager.getCustEmail
+        txtEmail.Text = LicManager.getCustEmail
         ValidateInput()
     End Sub
 
@@ -80,7 +78,7 @@ Public Class frmLicenceDetails
         Else
             ep.SetError(txtEmail, "This is not a valid e-mail address")
         End If
-        If SharedLibrary.modLicenceMath.IsLicenseValid(txt1.Text & txt2.Text & txt3.Text & txt4.Text & txt5.Text) Then
+        If modLicenceMath.IsLicenseValid(txt1.Text & txt2.Text & txt3.Text & txt4.Text & txt5.Text) Then
             ep.SetError(txt5, "")
         Else
             ep.SetError(txt5, "Licence is not valid")

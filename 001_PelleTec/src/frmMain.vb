@@ -25,6 +25,12 @@ Public Class frmMain
 
         bgLicenseCheck.RunWorkerAsync()
 
+        ' Anything short of a full licence runs as a trial, limited to TRIAL_LIMIT documents.
+        If LicManager.Instance.ValidateStoredLicense <> LicencingStatusType.licStatusFull Then
+            gIsTrial = True
+            Me.Text = Me.Tag & " (Trial)"
+        End If
+
         lblBCConn.Text = "Blue Chip: " & HumanReadableConnString(My.Settings.MisaviaConnection)
         lblEVMELIXConn.Text = "EVMELIX: " & HumanReadableConnString(My.Settings.EVMELIXConnection)
 
@@ -33,6 +39,8 @@ Public Class frmMain
 
         'update the 'Documents to transfer' label
         UpdateDocumentsToProcessLabel()
+
+        If WasRegistrationRequested() Then RegisterToolStripMenuItem.PerformClick()
 
     End Sub
 
