@@ -290,6 +290,7 @@ Public Class frmMain
                 Me.DocumentsToProcessTableAdapter1.Update(rowDocumentsToProcess)
 
                 SaveLastProcessedDocumentID(rowDocumentsToProcess.DocumentID)
+                iLastProcessedDocumentID = rowDocumentsToProcess.DocumentID
                 WriteSourceDataDetails.Write(rowDocumentsToProcess.DocumentID, rowDocumentsToProcess.PatientID)
 
                 dgvRecords.Rows.Add(New String() {rowDocumentsToProcess.DocumentID, "SUCCESS", "Successfully imported document.", DateTime.Now})

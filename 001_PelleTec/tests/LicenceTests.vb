@@ -40,6 +40,9 @@ Public Class LicenceTests
 
     <Fact>
     Public Sub WebCallsAgainstTheRefusingServiceAndWithoutService()
+        ' Mono's web service client swaps the AppDomain's configuration system, after which the
+        ' connection strings are gone: the settings the other tests use are read first.
+        Assert.Equal(Db.EVMELIX, PelleTec.My.MySettings.Default.EVMELIXConnection)
         ' Under Mono, a test's AppDomain takes the configured proxy only once DefaultWebProxy is read.
         Dim proxy As Net.IWebProxy = Net.WebRequest.DefaultWebProxy
         Dim manager As New LicWebManager

@@ -50,4 +50,24 @@ Public Class FormTests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub TestConnectionReachesTheStandInOnlyWithRightLoginAndDatabase()
+        Using f As New PelleTecConfig.frmConfig
+            Dim flags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+            Dim canConnect = Function() CBool(GetType(PelleTecConfig.frmConfig).GetMethod("canConnectToSQL", flags).Invoke(f,
+                                 {GetType(PelleTecConfig.frmConfig).GetMethod("GenerateMisaviaConnectionString", flags).Invoke(f, Nothing)}))
+            f.txtMisaviaServer.Text = "127.0.0.1,1433"
+            f.txtMisaviaDatabase.Text = "Misavia"
+            f.chkMisaviaTrusted.Checked = False
+            f.txtMisaviaUser.Text = "sa"
+            f.txtMisaviaPassword.Text = "PelleTec-dev-1"
+            Assert.True(canConnect())
+            f.txtMisaviaPassword.Text = "wrong"
+            Assert.False(canConnect())
+            f.txtMisaviaPassword.Text = "PelleTec-dev-1"
+            f.txtMisaviaDatabase.Text = "NoSuchDatabase"
+            Assert.False(canConnect())
+        End Using
+    End Sub
+
 End Class
