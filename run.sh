@@ -49,14 +49,12 @@ start_stubs() {
 }
 
 run_tests() {
-  local failed=0 passed=0 total=0 fails=0 out
+  local failed=0 passed=0 fails=0 out line t e f s
   for dll in 00*/tests/bin/Debug/net48/*.Tests.dll; do
     out=$(timeout 1200 mono "$HOME/.nuget/packages/xunit.runner.console/2.9.3/tools/net472/xunit.console.exe" "$dll" -noshadow -parallel none 2>&1) || failed=1
     echo "$out"
-    local line
-    line=$(echo "$out" | grep -E '^=== TEST EXECUTION SUMMARY|Total: [0-9]+' | grep -oE 'Total: [0-9]+, Errors: [0-9]+, Failed: [0-9]+, Skipped: [0-9]+' | tail -1)
+    line=$(echo "$out" | grep -oE 'Total: [0-9]+, Errors: [0-9]+, Failed: [0-9]+, Skipped: [0-9]+' | tail -1)
     [ -n "$line" ] || { failed=1; continue; }
-    local t f e s
     t=$(echo "$line" | sed -E 's/Total: ([0-9]+).*/\1/')
     e=$(echo "$line" | sed -E 's/.*Errors: ([0-9]+).*/\1/')
     f=$(echo "$line" | sed -E 's/.*Failed: ([0-9]+).*/\1/')
