@@ -6,7 +6,9 @@ Public Class TransferTests
     Implements IDisposable
 
     Private ReadOnly Folder As String = IO.Path.Combine(IO.Path.GetTempPath(), "PelleTec.Tests", "MEzy")
-    Private ReadOnly ExeFolder As String = PelleTec.My.MyProject.Application.Info.DirectoryPath
+    ' Store.dat and SourceData.dat stand beside the program.
+    Private Shared ReadOnly StoreFile As String = IO.Path.Combine(PelleTec.My.MyProject.Application.Info.DirectoryPath, "Store.dat")
+    Private Shared ReadOnly SourceDataFile As String = IO.Path.Combine(PelleTec.My.MyProject.Application.Info.DirectoryPath, "SourceData.dat")
     Private ReadOnly Messages As New List(Of String)
     Private WithEvents Answerer As New Timer With {.Interval = 50}
 
@@ -14,8 +16,8 @@ Public Class TransferTests
         Db.Clear()
         If Directory.Exists(Folder) Then Directory.Delete(Folder, True)
         Directory.CreateDirectory(Folder)
-        File.Delete(IO.Path.Combine(ExeFolder, "Store.dat"))
-        File.Delete(IO.Path.Combine(ExeFolder, "SourceData.dat"))
+        File.Delete(StoreFile)
+        File.Delete(SourceDataFile)
         PelleTec.My.MySettings.Default("MEzyFolder") = Folder
         PelleTec.My.MySettings.Default("MaxPerRun") = 0
         PelleTec.My.MySettings.Default("TransferToMD3") = "2"
@@ -112,8 +114,8 @@ Public Class TransferTests
             End Using
         Next
 
-        Assert.Equal("102", File.ReadAllText(IO.Path.Combine(ExeFolder, "Store.dat")))
-        Dim log = File.ReadAllLines(IO.Path.Combine(ExeFolder, "SourceData.dat")).Select(Function(l) l.Substring(15)).ToArray
+        Assert.Equal("102", File.ReadAllText(StoreFile))
+        Dim log = File.ReadAllLines(SourceDataFile).Select(Function(l) l.Substring(15)).ToArray
         Assert.Equal({"^BATCH START^^", "^101^10^", "^102^11^", "^BATCH FINISH^^"}, log)
     End Sub
 
@@ -123,7 +125,7 @@ Public Class TransferTests
         Db.AddDocument(102, 10, {2})
         Assert.Equal({"101 FAILED Misavia patient does not exist in Medical Director."}, Grid(Transfer(addPatients:=False)))
         Assert.Empty(Exported())
-        Assert.False(File.Exists(IO.Path.Combine(ExeFolder, "Store.dat")))
+        Assert.False(File.Exists(StoreFile))
 
         File.WriteAllText(IO.Path.Combine(Folder, "b_101.zip"), "")
         Assert.Equal({"101 FAILED Failed to move zip file to ManageEzy directory."}, Grid(Transfer()))
@@ -152,22 +154,22 @@ Public Class TransferTests
         Assert.Equal("29", form.lblDocumentsToTransfer.Text)
 
         PelleTec.My.MySettings.Default("MaxPerRun") = 0
-        File.Delete(IO.Path.Combine(ExeFolder, "Store.dat"))
+        File.Delete(StoreFile)
         Db.Execute(Db.Misavia, "UPDATE BCPeDocument SET Exported = 0")
         Directory.Delete(Folder, True)
         Directory.CreateDirectory(Folder)
         form = Transfer(trial:=True)
         Assert.Equal(30, Grid(form).Length)
-        Assert.Equal("30", File.ReadAllText(IO.Path.Combine(ExeFolder, "Store.dat")))
+        Assert.Equal("30", File.ReadAllText(StoreFile))
     End Sub
 
     <Fact>
     Public Sub LastProcessedDocumentIDIsStoredBesideTheProgram()
         Assert.Equal(0, ReadLastProcessedDocumentID())
         SaveLastProcessedDocumentID(42)
-        Assert.Equal("42", File.ReadAllText(IO.Path.Combine(ExeFolder, "Store.dat")))
+        Assert.Equal("42", File.ReadAllText(StoreFile))
         Assert.Equal(42, ReadLastProcessedDocumentID())
-        File.WriteAllText(IO.Path.Combine(ExeFolder, "Store.dat"), "forty")
+        File.WriteAllText(StoreFile, "forty")
         Assert.Throws(Of FormatException)(Function() ReadLastProcessedDocumentID())
     End Sub
 

@@ -3,7 +3,8 @@ Imports Microsoft.Win32
 Public Class ConfigParserTests
 
     ' ParseConfig looks in Program Files, which is /opt under Mono.
-    Private ReadOnly BlueDataFolder As String = My.Computer.FileSystem.SpecialDirectories.ProgramFiles & "/Health Communication Network/Blue Chip/BlueData"
+    Private ReadOnly InstallFolder As String = My.Computer.FileSystem.SpecialDirectories.ProgramFiles & "/Health Communication Network"
+    Private ReadOnly BlueDataFolder As String = InstallFolder & "/Blue Chip/BlueData"
     Private Const ConfigurationsKey As String = "Software\Health Communication Network\Configurations"
 
     Private Function ParseDatabaseInf(ByVal lines() As String) As PelleTecConfig.ConfigParserForBC
@@ -27,7 +28,7 @@ Public Class ConfigParserTests
             Assert.Equal("BCDemoDb", parser("bcdemo"))
             Assert.Equal("", parser.BCUserNameForProfile("BCDemo"))
         Finally
-            Directory.Delete(My.Computer.FileSystem.SpecialDirectories.ProgramFiles & "/Health Communication Network", True)
+            Directory.Delete(InstallFolder, True)
         End Try
     End Sub
 
@@ -38,7 +39,7 @@ Public Class ConfigParserTests
             Assert.False(parser.ParseConfig())
             Assert.Equal("Can not identify Server Name for configuration 'Clinic'", parser.LastError)
         Finally
-            Directory.Delete(My.Computer.FileSystem.SpecialDirectories.ProgramFiles & "/Health Communication Network", True)
+            Directory.Delete(InstallFolder, True)
         End Try
     End Sub
 
