@@ -7,8 +7,8 @@ Public Class TransferTests
 
     Private ReadOnly Folder As String = IO.Path.Combine(IO.Path.GetTempPath(), "PelleTec.Tests", "MEzy")
     ' Store.dat and SourceData.dat stand beside the program.
-    Private Shared ReadOnly StoreFile As String = IO.Path.Combine(PelleTec.My.MyProject.Application.Info.DirectoryPath, "Store.dat")
-    Private Shared ReadOnly SourceDataFile As String = IO.Path.Combine(PelleTec.My.MyProject.Application.Info.DirectoryPath, "SourceData.dat")
+    Private Shared ReadOnly StoreFile As String = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Store.dat")
+    Private Shared ReadOnly SourceDataFile As String = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "SourceData.dat")
     Private ReadOnly Messages As New List(Of String)
     Private WithEvents Answerer As New Timer With {.Interval = 50}
 

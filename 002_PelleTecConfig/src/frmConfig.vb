@@ -302,7 +302,7 @@ Public Class frmConfig
         'Support currenty hasn't implemented access to main MD3 db so currently we cannot 
         'upload documents there. EVMELIX and MD3 connections will be the same
         'until support opens this db up for us.
-        mConfigEditor.propertyEVMELIXConnection = GenerateMisaviaConnectionString()
+        mConfigEditor.propertyEVMELIXConnection = GenerateEVMELIXConnectionString()
 
         ' The Decimal from the control converts implicitly to the property's type.
         mConfigEditor.propertyMaxDocPerRun = numMaxPerRun.Value

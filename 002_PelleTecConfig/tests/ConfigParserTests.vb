@@ -15,18 +15,27 @@ Public Class ConfigParserTests
     End Function
 
     <Fact>
-    Public Sub DatabaseInfProfilesLeaveOutFileWideSectionsAndPassOverBCDemo()
+    Public Sub MisaviaAutoDetectFillsTheDefaultProfileAndATrustedOneForNoUser()
         Try
-            Dim parser = ParseDatabaseInf({"[CurrentVersion]", "Version=5", "[BCDemo]", "DBSQLServer=demo", "DBSQLDatabasePractice=BCDemoDb",
-                                           "[DefaultDatabase]", "Name=Clinic", "[Clinic]", "DBSQLServer=127.0.0.1,1433", "DBSQLDatabasePractice=Misavia", "DBSQLUsername=sa"})
-            Assert.True(parser.ParseConfig(), parser.LastError)
-            Assert.Equal({"BCDemo", "Clinic"}, parser.BCProfileNames)
-            Assert.Equal("Clinic", parser.DefaultBCProfileName)
-            Assert.Equal("127.0.0.1,1433", parser.BCServerNameForProfile("Clinic"))
-            Assert.Equal("Misavia", parser("Clinic"))
-            Assert.Equal("sa", parser.BCUserNameForProfile("Clinic"))
-            Assert.Equal("BCDemoDb", parser("bcdemo"))
-            Assert.Equal("", parser.BCUserNameForProfile("BCDemo"))
+            ParseDatabaseInf({"[CurrentVersion]", "Version=5", "[BCDemo]", "DBSQLServer=demo", "DBSQLDatabasePractice=BCDemoDb",
+                              "[DefaultDatabase]", "Name=Clinic", "[Clinic]", "DBSQLServer=127.0.0.1,1433", "DBSQLDatabasePractice=Misavia", "DBSQLUsername=sa"})
+            Using f As New PelleTecConfig.frmConfig
+                f.Show()
+                f.TabControl1.SelectedTab = f.TabPage2
+                f.btnMisaviaAutoDetect.PerformClick()
+                ' The file-wide sections are no profiles, and BCDemo listed first is passed over.
+                Assert.Equal({"BCDemo", "Clinic"}, f.cmbBCConfigNames.Items.Cast(Of String)())
+                Assert.Equal("Clinic", f.cmbBCConfigNames.Text)
+                Assert.Equal("127.0.0.1,1433", f.txtMisaviaServer.Text)
+                Assert.Equal("Misavia", f.txtMisaviaDatabase.Text)
+                Assert.Equal("sa", f.txtMisaviaUser.Text)
+                Assert.False(f.chkMisaviaTrusted.Checked)
+
+                f.cmbBCConfigNames.Text = "BCDemo"
+                Assert.Equal("BCDemoDb", f.txtMisaviaDatabase.Text)
+                Assert.True(f.chkMisaviaTrusted.Checked)
+                Assert.Equal("", f.txtMisaviaPassword.Text)
+            End Using
         Finally
             Directory.Delete(InstallFolder, True)
         End Try
@@ -44,7 +53,7 @@ Public Class ConfigParserTests
     End Sub
 
     <Fact>
-    Public Sub RegistryConfigurationsPassOverSampleData()
+    Public Sub MedicalDirectorAndManageEzyAutoDetectListDescriptionsAndPassOverSampleData()
         Try
             For Each c In {({"sample", "EVMELIX Sample Data", "SampleDb", "SampleDocs", "sample-server"}),
                            ({"live", "Clinic Live", "EVMELIX", "EVMELIX_MNGEZY", "127.0.0.1,1433"})}
@@ -55,16 +64,25 @@ Public Class ConfigParserTests
                     key.SetValue("Server", c(4))
                 End Using
             Next
-            Dim parser As New PelleTecConfig.ConfigParserForMD
-            Assert.True(parser.ParseConfig())
-            ' Mono's registry keeps key names in lower case.
-            Assert.Equal({"sample", "live"}, parser.MDProfileNames)
-            Assert.Equal("Clinic Live", parser.DefaultMDProfileName)
-            Assert.Equal("Clinic Live", parser("live"))
-            Assert.Equal("EVMELIX", parser.MDDatabaseNameForDescription("Clinic Live"))
-            Assert.Equal("EVMELIX_MNGEZY", parser.MEzyDatabaseNameForDescription("Clinic Live"))
-            Assert.Equal("127.0.0.1,1433", parser.MDServerNameForDescription("Clinic Live"))
-            Assert.Equal("", parser.MDServerNameForDescription("Unknown"))
+            Using f As New PelleTecConfig.frmConfig
+                f.Show()
+                f.TabControl1.SelectedTab = f.TabPage3
+                f.btnMDAutoDetect.PerformClick()
+                Assert.Equal({"EVMELIX Sample Data", "Clinic Live"}, f.cmbMD3ConfigNames.Items.Cast(Of String)())
+                Assert.Equal("Clinic Live", f.cmbMD3ConfigNames.Text)
+                Assert.Equal("127.0.0.1,1433", f.txtMDServer.Text)
+                Assert.Equal("EVMELIX", f.txtMDDatabase.Text)
+                Assert.Equal("sa", f.txtMDUser.Text)
+
+                f.TabControl1.SelectedTab = f.TabPage4
+                f.btnMEzyAutoDetect.PerformClick()
+                Assert.Equal({"EVMELIX Sample Data", "Clinic Live"}, f.cmbMEzyConfigNames.Items.Cast(Of String)())
+                Assert.Equal("127.0.0.1,1433", f.txtMEzyServer.Text)
+                Assert.Equal("EVMELIX_MNGEZY", f.txtMEzyDatabase.Text)
+                f.cmbMEzyConfigNames.Text = "EVMELIX Sample Data"
+                Assert.Equal("sample-server", f.txtMEzyServer.Text)
+                Assert.Equal("SampleDocs", f.txtMEzyDatabase.Text)
+            End Using
         Finally
             Registry.LocalMachine.DeleteSubKeyTree("Software\Health Communication Network", False)
         End Try

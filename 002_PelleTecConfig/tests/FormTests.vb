@@ -38,9 +38,9 @@ Public Class FormTests
             Assert.False(misavia.IntegratedSecurity)
             Assert.Equal("sa", misavia.UserID)
             Assert.Equal("secret", misavia.Password)
-            ' EVMELIX is saved with the Misavia connection, MD3 with the MD3 tab's fields.
-            Assert.Equal(saved.propertyMisaviaConnection, saved.propertyEVMELIXConnection)
-            Assert.Contains("EVMELIX20180305", saved.propertyMD3Connection)
+            ' EVMELIX and MD3 are both saved from the MD3 tab's fields.
+            Assert.Equal("EVMELIX20180305", New Data.SqlClient.SqlConnectionStringBuilder(saved.propertyEVMELIXConnection).InitialCatalog)
+            Assert.Equal(saved.propertyMD3Connection, saved.propertyEVMELIXConnection)
             Assert.True(New Data.SqlClient.SqlConnectionStringBuilder(saved.propertyMEzyConnection).IntegratedSecurity)
             Assert.Equal(7, saved.propertyMaxDocPerRun)
             Assert.Equal(1, saved.propertyTransferToMD3Type)
