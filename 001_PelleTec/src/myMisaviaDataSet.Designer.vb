@@ -595,12 +595,6 @@ Partial Public Class myMisaviaDataSet
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function FindBySuburbID(ByVal SuburbID As Integer) As BCPeSuburbRow
-            Return CType(Me.Rows.Find(New Object() {SuburbID}),BCPeSuburbRow)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As BCPeSuburbDataTable = CType(MyBase.Clone,BCPeSuburbDataTable)
             cln.InitVars
@@ -667,12 +661,6 @@ Partial Public Class myMisaviaDataSet
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function NewBCPeSuburbRow() As BCPeSuburbRow
-            Return CType(Me.NewRow,BCPeSuburbRow)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New BCPeSuburbRow(builder)
         End Function
@@ -717,12 +705,6 @@ Partial Public Class myMisaviaDataSet
             If (Not (Me.BCPeSuburbRowDeletingEvent) Is Nothing) Then
                 RaiseEvent BCPeSuburbRowDeleting(Me, New BCPeSuburbRowChangeEvent(CType(e.Row,BCPeSuburbRow), e.Action))
             End If
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub RemoveBCPeSuburbRow(ByVal row As BCPeSuburbRow)
-            Me.Rows.Remove(row)
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -831,39 +813,6 @@ Partial Public Class myMisaviaDataSet
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property Deleted() As Boolean
-            Get
-                Return CType(Me(Me.tableDocumentsToProcess.DeletedColumn),Boolean)
-            End Get
-            Set
-                Me(Me.tableDocumentsToProcess.DeletedColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property DeferPrinting() As Boolean
-            Get
-                Return CType(Me(Me.tableDocumentsToProcess.DeferPrintingColumn),Boolean)
-            End Get
-            Set
-                Me(Me.tableDocumentsToProcess.DeferPrintingColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property PractReview() As Boolean
-            Get
-                Return CType(Me(Me.tableDocumentsToProcess.PractReviewColumn),Boolean)
-            End Get
-            Set
-                Me(Me.tableDocumentsToProcess.PractReviewColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Property PatientID() As Integer
             Get
                 Return CType(Me(Me.tableDocumentsToProcess.PatientIDColumn),Integer)
@@ -922,81 +871,6 @@ Partial Public Class myMisaviaDataSet
             Me.tableBCPeDocumentFile = CType(Me.Table,BCPeDocumentFileDataTable)
         End Sub
         
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property DocumentFileID() As Integer
-            Get
-                Return CType(Me(Me.tableBCPeDocumentFile.DocumentFileIDColumn),Integer)
-            End Get
-            Set
-                Me(Me.tableBCPeDocumentFile.DocumentFileIDColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property DocumentID() As Integer
-            Get
-                Return CType(Me(Me.tableBCPeDocumentFile.DocumentIDColumn),Integer)
-            End Get
-            Set
-                Me(Me.tableBCPeDocumentFile.DocumentIDColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property FileData() As Byte()
-            Get
-                Try 
-                    Return CType(Me(Me.tableBCPeDocumentFile.FileDataColumn),Byte())
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'FileData' in table 'BCPeDocumentFile' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableBCPeDocumentFile.FileDataColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property FileType() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableBCPeDocumentFile.FileTypeColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'FileType' in table 'BCPeDocumentFile' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableBCPeDocumentFile.FileTypeColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsFileDataNull() As Boolean
-            Return Me.IsNull(Me.tableBCPeDocumentFile.FileDataColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetFileDataNull()
-            Me(Me.tableBCPeDocumentFile.FileDataColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsFileTypeNull() As Boolean
-            Return Me.IsNull(Me.tableBCPeDocumentFile.FileTypeColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetFileTypeNull()
-            Me(Me.tableBCPeDocumentFile.FileTypeColumn) = Global.System.Convert.DBNull
-        End Sub
     End Class
     
     '''<summary>
@@ -1014,159 +888,6 @@ Partial Public Class myMisaviaDataSet
             Me.tableBCPeDocument = CType(Me.Table,BCPeDocumentDataTable)
         End Sub
         
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property DocumentID() As Integer
-            Get
-                Return CType(Me(Me.tableBCPeDocument.DocumentIDColumn),Integer)
-            End Get
-            Set
-                Me(Me.tableBCPeDocument.DocumentIDColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property Title() As String
-            Get
-                Return CType(Me(Me.tableBCPeDocument.TitleColumn),String)
-            End Get
-            Set
-                Me(Me.tableBCPeDocument.TitleColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property UserID() As Integer
-            Get
-                Return CType(Me(Me.tableBCPeDocument.UserIDColumn),Integer)
-            End Get
-            Set
-                Me(Me.tableBCPeDocument.UserIDColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property PatientID() As Integer
-            Get
-                Return CType(Me(Me.tableBCPeDocument.PatientIDColumn),Integer)
-            End Get
-            Set
-                Me(Me.tableBCPeDocument.PatientIDColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property AccountID() As Integer
-            Get
-                Return CType(Me(Me.tableBCPeDocument.AccountIDColumn),Integer)
-            End Get
-            Set
-                Me(Me.tableBCPeDocument.AccountIDColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property ReferralID() As Integer
-            Get
-                Return CType(Me(Me.tableBCPeDocument.ReferralIDColumn),Integer)
-            End Get
-            Set
-                Me(Me.tableBCPeDocument.ReferralIDColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property DocumentTemplateID() As Integer
-            Get
-                Return CType(Me(Me.tableBCPeDocument.DocumentTemplateIDColumn),Integer)
-            End Get
-            Set
-                Me(Me.tableBCPeDocument.DocumentTemplateIDColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property CreateDate() As Integer
-            Get
-                Return CType(Me(Me.tableBCPeDocument.CreateDateColumn),Integer)
-            End Get
-            Set
-                Me(Me.tableBCPeDocument.CreateDateColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property DeferPrinting() As Boolean
-            Get
-                Return CType(Me(Me.tableBCPeDocument.DeferPrintingColumn),Boolean)
-            End Get
-            Set
-                Me(Me.tableBCPeDocument.DeferPrintingColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property PractReview() As Boolean
-            Get
-                Return CType(Me(Me.tableBCPeDocument.PractReviewColumn),Boolean)
-            End Get
-            Set
-                Me(Me.tableBCPeDocument.PractReviewColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property Deleted() As Boolean
-            Get
-                Return CType(Me(Me.tableBCPeDocument.DeletedColumn),Boolean)
-            End Get
-            Set
-                Me(Me.tableBCPeDocument.DeletedColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property CreateTime() As Integer
-            Get
-                Return CType(Me(Me.tableBCPeDocument.CreateTimeColumn),Integer)
-            End Get
-            Set
-                Me(Me.tableBCPeDocument.CreateTimeColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property ReferralOverrideType() As Byte
-            Get
-                Return CType(Me(Me.tableBCPeDocument.ReferralOverrideTypeColumn),Byte)
-            End Get
-            Set
-                Me(Me.tableBCPeDocument.ReferralOverrideTypeColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property Exported() As Boolean
-            Get
-                Return CType(Me(Me.tableBCPeDocument.ExportedColumn),Boolean)
-            End Get
-            Set
-                Me(Me.tableBCPeDocument.ExportedColumn) = value
-            End Set
-        End Property
     End Class
     
     '''<summary>
@@ -1219,17 +940,6 @@ Partial Public Class myMisaviaDataSet
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property Initial() As String
-            Get
-                Return CType(Me(Me.tableBCPePatient.InitialColumn),String)
-            End Get
-            Set
-                Me(Me.tableBCPePatient.InitialColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Property Surname() As String
             Get
                 Return CType(Me(Me.tableBCPePatient.SurnameColumn),String)
@@ -1241,34 +951,12 @@ Partial Public Class myMisaviaDataSet
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property FileNo() As String
-            Get
-                Return CType(Me(Me.tableBCPePatient.FileNoColumn),String)
-            End Get
-            Set
-                Me(Me.tableBCPePatient.FileNoColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Property Gender() As String
             Get
                 Return CType(Me(Me.tableBCPePatient.GenderColumn),String)
             End Get
             Set
                 Me(Me.tableBCPePatient.GenderColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property Salutation() As String
-            Get
-                Return CType(Me(Me.tableBCPePatient.SalutationColumn),String)
-            End Get
-            Set
-                Me(Me.tableBCPePatient.SalutationColumn) = value
             End Set
         End Property
         
@@ -1302,28 +990,6 @@ Partial Public Class myMisaviaDataSet
             End Get
             Set
                 Me(Me.tableBCPePatient.MedicareRefColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property VeteranCardNo() As String
-            Get
-                Return CType(Me(Me.tableBCPePatient.VeteranCardNoColumn),String)
-            End Get
-            Set
-                Me(Me.tableBCPePatient.VeteranCardNoColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property IsVeteran() As Boolean
-            Get
-                Return CType(Me(Me.tableBCPePatient.IsVeteranColumn),Boolean)
-            End Get
-            Set
-                Me(Me.tableBCPePatient.IsVeteranColumn) = value
             End Set
         End Property
         
@@ -1384,177 +1050,12 @@ Partial Public Class myMisaviaDataSet
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property OccupID() As Integer
-            Get
-                Return CType(Me(Me.tableBCPePatient.OccupIDColumn),Integer)
-            End Get
-            Set
-                Me(Me.tableBCPePatient.OccupIDColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property Email() As String
-            Get
-                Return CType(Me(Me.tableBCPePatient.EmailColumn),String)
-            End Get
-            Set
-                Me(Me.tableBCPePatient.EmailColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property Comment() As String
-            Get
-                Return CType(Me(Me.tableBCPePatient.CommentColumn),String)
-            End Get
-            Set
-                Me(Me.tableBCPePatient.CommentColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property Notes() As String
-            Get
-                Return CType(Me(Me.tableBCPePatient.NotesColumn),String)
-            End Get
-            Set
-                Me(Me.tableBCPePatient.NotesColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property LegacyHistory() As String
-            Get
-                Return CType(Me(Me.tableBCPePatient.LegacyHistoryColumn),String)
-            End Get
-            Set
-                Me(Me.tableBCPePatient.LegacyHistoryColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property DefAcctPractID() As Integer
-            Get
-                Return CType(Me(Me.tableBCPePatient.DefAcctPractIDColumn),Integer)
-            End Get
-            Set
-                Me(Me.tableBCPePatient.DefAcctPractIDColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property Balance() As Decimal
-            Get
-                Return CType(Me(Me.tableBCPePatient.BalanceColumn),Decimal)
-            End Get
-            Set
-                Me(Me.tableBCPePatient.BalanceColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Property DOB() As Integer
             Get
                 Return CType(Me(Me.tableBCPePatient.DOBColumn),Integer)
             End Get
             Set
                 Me(Me.tableBCPePatient.DOBColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property FirstVisitDate() As Integer
-            Get
-                Return CType(Me(Me.tableBCPePatient.FirstVisitDateColumn),Integer)
-            End Get
-            Set
-                Me(Me.tableBCPePatient.FirstVisitDateColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property BadDebt() As Boolean
-            Get
-                Return CType(Me(Me.tableBCPePatient.BadDebtColumn),Boolean)
-            End Get
-            Set
-                Me(Me.tableBCPePatient.BadDebtColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property Adjusted() As Boolean
-            Get
-                Return CType(Me(Me.tableBCPePatient.AdjustedColumn),Boolean)
-            End Get
-            Set
-                Me(Me.tableBCPePatient.AdjustedColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property Deleted() As Boolean
-            Get
-                Return CType(Me(Me.tableBCPePatient.DeletedColumn),Boolean)
-            End Get
-            Set
-                Me(Me.tableBCPePatient.DeletedColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property UR_NO() As String
-            Get
-                Return CType(Me(Me.tableBCPePatient.UR_NOColumn),String)
-            End Get
-            Set
-                Me(Me.tableBCPePatient.UR_NOColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property HICVerifyRequired() As Boolean
-            Get
-                Return CType(Me(Me.tableBCPePatient.HICVerifyRequiredColumn),Boolean)
-            End Get
-            Set
-                Me(Me.tableBCPePatient.HICVerifyRequiredColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property HICLastVerifiedDate() As Integer
-            Get
-                Return CType(Me(Me.tableBCPePatient.HICLastVerifiedDateColumn),Integer)
-            End Get
-            Set
-                Me(Me.tableBCPePatient.HICLastVerifiedDateColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property HICLastVerifiedTime() As Integer
-            Get
-                Return CType(Me(Me.tableBCPePatient.HICLastVerifiedTimeColumn),Integer)
-            End Get
-            Set
-                Me(Me.tableBCPePatient.HICLastVerifiedTimeColumn) = value
             End Set
         End Property
         
@@ -1571,17 +1072,6 @@ Partial Public Class myMisaviaDataSet
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property InActive() As Boolean
-            Get
-                Return CType(Me(Me.tableBCPePatient.InActiveColumn),Boolean)
-            End Get
-            Set
-                Me(Me.tableBCPePatient.InActiveColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Property SMSOptOut() As Boolean
             Get
                 Return CType(Me(Me.tableBCPePatient.SMSOptOutColumn),Boolean)
@@ -1591,60 +1081,6 @@ Partial Public Class myMisaviaDataSet
             End Set
         End Property
         
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property MDPatientID() As Integer
-            Get
-                Return CType(Me(Me.tableBCPePatient.MDPatientIDColumn),Integer)
-            End Get
-            Set
-                Me(Me.tableBCPePatient.MDPatientIDColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property POAddress1() As String
-            Get
-                Return CType(Me(Me.tableBCPePatient.POAddress1Column),String)
-            End Get
-            Set
-                Me(Me.tableBCPePatient.POAddress1Column) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property POAddress2() As String
-            Get
-                Return CType(Me(Me.tableBCPePatient.POAddress2Column),String)
-            End Get
-            Set
-                Me(Me.tableBCPePatient.POAddress2Column) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property POSuburbID() As Integer
-            Get
-                Return CType(Me(Me.tableBCPePatient.POSuburbIDColumn),Integer)
-            End Get
-            Set
-                Me(Me.tableBCPePatient.POSuburbIDColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property DefaultAddress() As Byte
-            Get
-                Return CType(Me(Me.tableBCPePatient.DefaultAddressColumn),Byte)
-            End Get
-            Set
-                Me(Me.tableBCPePatient.DefaultAddressColumn) = value
-            End Set
-        End Property
     End Class
     
     '''<summary>
@@ -1664,34 +1100,12 @@ Partial Public Class myMisaviaDataSet
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property SuburbID() As Integer
-            Get
-                Return CType(Me(Me.tableBCPeSuburb.SuburbIDColumn),Integer)
-            End Get
-            Set
-                Me(Me.tableBCPeSuburb.SuburbIDColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Property Name() As String
             Get
                 Return CType(Me(Me.tableBCPeSuburb.NameColumn),String)
             End Get
             Set
                 Me(Me.tableBCPeSuburb.NameColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property State() As String
-            Get
-                Return CType(Me(Me.tableBCPeSuburb.StateColumn),String)
-            End Get
-            Set
-                Me(Me.tableBCPeSuburb.StateColumn) = value
             End Set
         End Property
         
@@ -1706,49 +1120,6 @@ Partial Public Class myMisaviaDataSet
             End Set
         End Property
         
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property Comment() As String
-            Get
-                Return CType(Me(Me.tableBCPeSuburb.CommentColumn),String)
-            End Get
-            Set
-                Me(Me.tableBCPeSuburb.CommentColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property Visible() As Boolean
-            Get
-                Return CType(Me(Me.tableBCPeSuburb.VisibleColumn),Boolean)
-            End Get
-            Set
-                Me(Me.tableBCPeSuburb.VisibleColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property Preference() As Integer
-            Get
-                Return CType(Me(Me.tableBCPeSuburb.PreferenceColumn),Integer)
-            End Get
-            Set
-                Me(Me.tableBCPeSuburb.PreferenceColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property Deleted() As Boolean
-            Get
-                Return CType(Me(Me.tableBCPeSuburb.DeletedColumn),Boolean)
-            End Get
-            Set
-                Me(Me.tableBCPeSuburb.DeletedColumn) = value
-            End Set
-        End Property
     End Class
     
     '''<summary>
