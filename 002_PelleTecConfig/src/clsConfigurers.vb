@@ -254,7 +254,9 @@ Public Class ConfigParserForMD
             For i = 0 To aDescriptions.Length - 1
                 If aDescriptions(i) = pDescription Then
                     key = Registry.LocalMachine.OpenSubKey(cEVMELIXReg + "\" + aMDSystems(i))
-                    Return CStr(key.GetValue("Database"))
+                    Using key
+                        Return CStr(key.GetValue("Database"))
+                    End Using
                 End If
             Next
             Return ""
@@ -270,7 +272,9 @@ Public Class ConfigParserForMD
             For i = 0 To aDescriptions.Length - 1
                 If aDescriptions(i) = pDescription Then
                     key = Registry.LocalMachine.OpenSubKey(cEVMELIXReg + "\" + aMDSystems(i))
-                    Return CStr(key.GetValue("DocumentDatabase"))
+                    Using key
+                        Return CStr(key.GetValue("DocumentDatabase"))
+                    End Using
                 End If
             Next
             Return ""
@@ -283,7 +287,9 @@ Public Class ConfigParserForMD
             For i = 0 To aDescriptions.Length - 1
                 If aDescriptions(i) = pDescription Then
                     key = Registry.LocalMachine.OpenSubKey(cEVMELIXReg + "\" + aMDSystems(i))
-                    Return CStr(key.GetValue("Server"))
+                    Using key
+                        Return CStr(key.GetValue("Server"))
+                    End Using
                 End If
             Next
             Return ""
@@ -299,7 +305,9 @@ Public Class ConfigParserForMD
             For i = 0 To aDescriptions.Length - 1
                 If aDescriptions(i) = pDescription Then
                     key = Registry.LocalMachine.OpenSubKey(cEVMELIXReg + "\" + aMDSystems(i))
-                    Return CStr(key.GetValue("DocumentDatabase"))
+                    Using key
+                        Return CStr(key.GetValue("DocumentDatabase"))
+                    End Using
                 End If
             Next
             Return ""
@@ -308,6 +316,7 @@ Public Class ConfigParserForMD
 
     Public Function ParseConfig() As Boolean
         mLastError = ""
+        iArrSize = 0
         Dim key As RegistryKey
         ' Each subkey of this key is one configuration.
         key = Registry.LocalMachine.OpenSubKey(cEVMELIXReg)
@@ -317,6 +326,7 @@ Public Class ConfigParserForMD
         End If
         Dim groupNames() As String
         groupNames = key.GetSubKeyNames()
+        key.Close()
         Dim s As String
         For Each s In groupNames
             iArrSize += 1
@@ -331,6 +341,7 @@ Public Class ConfigParserForMD
         For i = 0 To aMDSystems.Length - 1
             key = Registry.LocalMachine.OpenSubKey(cEVMELIXReg + "\" + aMDSystems(i))
             aDescriptions(i) = CStr(key.GetValue("Description"))
+            key.Close()
         Next
 
         Return True

@@ -10,7 +10,6 @@ Public Class frmConfig
     ''' </summary>
     Private mConfigEditor As New clsConfig(My.Application.Info.DirectoryPath & "\" & EXECONFIG_FILENAME)
     Const BCSA_USER As String = "sa"
-    Const BCSA_PASSWORD As String = "YOUR_SA_PASSWORD"
 
     ' object passed from configuration app to store connection setting info
     Dim oBC As ConfigParserForBC
@@ -185,13 +184,13 @@ Public Class frmConfig
         txtMisaviaServer.Text = oBC.BCServerNameForProfile(sProfileName)
         txtMisaviaDatabase.Text = oBC.BCDatabaseNameForProfile(sProfileName)
         txtMisaviaUser.Text = oBC.BCUserNameForProfile(sProfileName)
-        ' An empty user name for the profile means a trusted connection. Any named user gets the
-        ' constant password, not one read from the profile.
+        ' An empty user name for the profile means a trusted connection. For any named user the
+        ' password is emptied for the user to type; none is read from the profile.
         If txtMisaviaUser.Text = "" Then
             txtMisaviaPassword.Text = ""
             chkMisaviaTrusted.Checked = True
         Else
-            txtMisaviaPassword.Text = BCSA_PASSWORD
+            txtMisaviaPassword.Text = ""
             chkMisaviaTrusted.Checked = False
         End If
 
@@ -203,10 +202,10 @@ Public Class frmConfig
 
         txtMDDatabase.Text = oMD.MDDatabaseNameForDescription(sProfileName)
         txtMDServer.Text = oMD.MDServerNameForDescription(sProfileName)
-        ' MD3 profiles always switch to a SQL login with the constant user and password, whatever
-        ' the profile holds.
+        ' MD3 profiles always switch to a SQL login as the constant user, whatever the profile
+        ' holds, with the password emptied for the user to type.
         txtMDUser.Text = BCSA_USER
-        txtMDPassword.Text = BCSA_PASSWORD
+        txtMDPassword.Text = ""
         chkMDTrusted.Checked = False
         txtMDUser.Enabled = True
         txtMDPassword.Enabled = True
@@ -221,7 +220,7 @@ Public Class frmConfig
         'we use the same server name for both ME and MD
         txtMEzyServer.Text = oMD.MDServerNameForDescription(sProfileName)
         txtMEzyUser.Text = BCSA_USER
-        txtMEzyPassword.Text = BCSA_PASSWORD
+        txtMEzyPassword.Text = ""
         chkMEzyTrusted.Checked = False
         txtMEzyUser.Enabled = True
         txtMEzyPassword.Enabled = True
@@ -266,17 +265,19 @@ Public Class frmConfig
         End If
 
         sqlBuilderEVMELIX.ConnectionString = mConfigEditor.propertyEVMELIXConnection
-        ' These lines run after the MD3 block, so the MD3 tab fields end up holding the EVMELIX
-        ' connection values, and saving writes those fields back as the MD3 connection.
-        txtMDServer.Text = sqlBuilderEVMELIX.DataSource
-        txtMDDatabase.Text = sqlBuilderEVMELIX.InitialCatalog
-        txtMDUser.Text = sqlBuilderEVMELIX.UserID
-        txtMDPassword.Text = sqlBuilderEVMELIX.Password
-        chkMDTrusted.Checked = sqlBuilderEVMELIX.IntegratedSecurity
+        ' Only when no MD3 connection is stored do the MD3 tab fields take the EVMELIX connection
+        ' values; saving writes those fields back as both connections.
+        If mConfigEditor.propertyMD3Connection = "" Then
+            txtMDServer.Text = sqlBuilderEVMELIX.DataSource
+            txtMDDatabase.Text = sqlBuilderEVMELIX.InitialCatalog
+            txtMDUser.Text = sqlBuilderEVMELIX.UserID
+            txtMDPassword.Text = sqlBuilderEVMELIX.Password
+            chkMDTrusted.Checked = sqlBuilderEVMELIX.IntegratedSecurity
 
-        If chkMDTrusted.Checked Then
-            txtMDUser.Enabled = False
-            txtMDPassword.Enabled = False
+            If chkMDTrusted.Checked Then
+                txtMDUser.Enabled = False
+                txtMDPassword.Enabled = False
+            End If
         End If
 
         sqlBuilderMEzy.ConnectionString = mConfigEditor.propertyMEzyConnection

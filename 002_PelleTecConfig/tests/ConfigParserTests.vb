@@ -29,6 +29,8 @@ Public Class ConfigParserTests
                 Assert.Equal("127.0.0.1,1433", f.txtMisaviaServer.Text)
                 Assert.Equal("Misavia", f.txtMisaviaDatabase.Text)
                 Assert.Equal("sa", f.txtMisaviaUser.Text)
+                ' No built-in password is filled in: the user types it.
+                Assert.Equal("", f.txtMisaviaPassword.Text)
                 Assert.False(f.chkMisaviaTrusted.Checked)
 
                 f.cmbBCConfigNames.Text = "BCDemo"
@@ -73,6 +75,7 @@ Public Class ConfigParserTests
                 Assert.Equal("127.0.0.1,1433", f.txtMDServer.Text)
                 Assert.Equal("EVMELIX", f.txtMDDatabase.Text)
                 Assert.Equal("sa", f.txtMDUser.Text)
+                Assert.Equal("", f.txtMDPassword.Text)
 
                 f.TabControl1.SelectedTab = f.TabPage4
                 f.btnMEzyAutoDetect.PerformClick()

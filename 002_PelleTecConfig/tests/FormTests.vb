@@ -5,6 +5,9 @@ Public Class FormTests
         Dim path As String = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "PelleTec.exe.config")
         Dim original As String = File.ReadAllText(path)
         Try
+            Dim stored As New PelleTecConfig.clsConfig(path)
+            stored.propertyMD3Connection = "Data Source=127.0.0.1,1433;Initial Catalog=MD3Live;Integrated Security=True"
+            stored.Save()
             Using f As New PelleTecConfig.frmConfig
                 f.Show()
                 Assert.Equal(0D, f.numMaxPerRun.Value)
@@ -13,8 +16,8 @@ Public Class FormTests
                 Assert.Equal("MisaVia20180305", f.txtMisaviaDatabase.Text)
                 Assert.True(f.chkMisaviaTrusted.Checked)
                 Assert.False(f.txtMisaviaUser.Enabled)
-                ' The MD3 tab shows the EVMELIX connection.
-                Assert.Equal("EVMELIX20180305", f.txtMDDatabase.Text)
+                ' The MD3 tab shows the stored MD3 connection, not the EVMELIX one.
+                Assert.Equal("MD3Live", f.txtMDDatabase.Text)
                 Assert.Equal("EVMELIX_MNGEZY", f.txtMEzyDatabase.Text)
 
                 f.chkMisaviaTrusted.Checked = False
@@ -39,7 +42,7 @@ Public Class FormTests
             Assert.Equal("sa", misavia.UserID)
             Assert.Equal("secret", misavia.Password)
             ' EVMELIX and MD3 are both saved from the MD3 tab's fields.
-            Assert.Equal("EVMELIX20180305", New Data.SqlClient.SqlConnectionStringBuilder(saved.propertyEVMELIXConnection).InitialCatalog)
+            Assert.Equal("MD3Live", New Data.SqlClient.SqlConnectionStringBuilder(saved.propertyEVMELIXConnection).InitialCatalog)
             Assert.Equal(saved.propertyMD3Connection, saved.propertyEVMELIXConnection)
             Assert.True(New Data.SqlClient.SqlConnectionStringBuilder(saved.propertyMEzyConnection).IntegratedSecurity)
             Assert.Equal(7, saved.propertyMaxDocPerRun)
