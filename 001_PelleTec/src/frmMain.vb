@@ -87,7 +87,12 @@ Public Class frmMain
 
             WriteSourceDataDetails.Write(1, 1)
 
-            DoTransferDocuments()
+            Try
+                DoTransferDocuments()
+            Catch ex As Exception
+                My.Application.Log.WriteException(ex, TraceEventType.Critical, "DoTransferDocuments failed")
+                MsgBox("Exception occured in DoTransferDocuments: " & vbCrLf & ex.Message)
+            End Try
 
             WriteSourceDataDetails.Write(0, 0)
 
@@ -260,6 +265,8 @@ Public Class frmMain
                 Me.dgvRecords.Rows.Add(New String() {rowDocumentsToProcess.DocumentID, "FAILED", "Failed to compress Misavia document.", DateTime.Now})
                 Exit For
             End If
+            ' Only the password-protected zip is needed from here on, so the plain RTF goes now.
+            File.Delete(sRTFPath)
 
             Dim pCM_Patient As MyEVMELIXDataSet.CM_PATIENTRow
             If newCMPatientRow Is Nothing Then
@@ -282,6 +289,7 @@ Public Class frmMain
                 ' everything after it are picked up again on the next run.
                 Exit For
             End If
+            File.Delete(sZIPPath)
 
             ' The exported flag is saved before the last processed ID. A failure in either one is
             ' logged and stops the run.
@@ -547,10 +555,12 @@ Public Class frmMain
             sPath = sPath & "\"
         End If
 
-        sPath = sPath & "\" & ZipFileName
+        ' The zip is filed in the subfolder that DMS_ITEM records for it.
+        sPath = sPath & MNGEzySubfolder
 
         Try
-            File.Copy(ZipPath, sPath, False)
+            Directory.CreateDirectory(sPath)
+            File.Copy(ZipPath, sPath & "\" & ZipFileName, False)
             Return True
         Catch ex As Exception
             My.Application.Log.WriteException(ex, TraceEventType.Critical, "MoveToManageEzyFolder failed")

@@ -104,7 +104,10 @@ Public Class TransferTests
         Assert.Equal("John Smith", items(1)(5))
 
         For Each doc In {(101, rtf1), (102, rtf2)}
-            Dim zipPath = IO.Path.Combine(Folder, "b_" & doc.Item1 & ".zip")
+            ' Each zip is filed in the subfolder DMS_ITEM records, and no copy stays in the temp folder.
+            Dim zipPath = IO.Path.Combine(Folder, "00000001", "b_" & doc.Item1 & ".zip")
+            Assert.False(File.Exists(IO.Path.Combine(IO.Path.GetTempPath(), "b_" & doc.Item1 & ".rtf")))
+            Assert.False(File.Exists(IO.Path.Combine(IO.Path.GetTempPath(), "b_" & doc.Item1 & ".zip")))
             Assert.Equal(New FileInfo(zipPath).Length, CLng(items(doc.Item1 - 101)(3)))
             Using zip = ZipFile.Read(zipPath), content As New MemoryStream
                 Dim entry = zip.Entries.Single
@@ -127,11 +130,21 @@ Public Class TransferTests
         Assert.Empty(Exported())
         Assert.False(File.Exists(StoreFile))
 
-        File.WriteAllText(IO.Path.Combine(Folder, "b_101.zip"), "")
+        ' A file with no data fails at export, and again on the next run of the same window.
+        Db.Execute(Db.Misavia, "UPDATE BCPeDocumentFile SET FileData = NULL WHERE DocumentID = @p0", 101)
+        Dim form = Transfer()
+        Answerer.Start()
+        Invoke(form, "btnStart_Click", form.btnStart, EventArgs.Empty)
+        Answerer.Stop()
+        Assert.Equal({"101 FAILED Failed to export Misavia document.", "101 FAILED Failed to export Misavia document."}, Grid(form))
+        Db.Execute(Db.Misavia, "UPDATE BCPeDocumentFile SET FileData = @p0 WHERE DocumentID = 101", New Byte() {1})
+
+        Directory.CreateDirectory(IO.Path.Combine(Folder, "00000001"))
+        File.WriteAllText(IO.Path.Combine(Folder, "00000001", "b_101.zip"), "")
         Assert.Equal({"101 FAILED Failed to move zip file to ManageEzy directory."}, Grid(Transfer()))
         Assert.Empty(Exported())
 
-        File.Delete(IO.Path.Combine(Folder, "b_101.zip"))
+        File.Delete(IO.Path.Combine(Folder, "00000001", "b_101.zip"))
         Db.Execute(Db.Misavia, "DELETE FROM BCPePatient WHERE PatientID = @p0", 10)
         Assert.Equal({"101 SUCCESS Successfully imported document.", "102 FAILED Patient was not found in BCPePatient table."}, Grid(Transfer()))
         Assert.Equal({101}, Exported())
@@ -140,6 +153,18 @@ Public Class TransferTests
         Messages.Clear()
         Assert.Empty(Grid(Transfer()))
         Assert.Equal("Your Medical Director documents is most up to date.", Messages(1))
+
+        ' With no DMS_CONTROL row the run ends with its error, Stop is disabled again and the batch is closed.
+        Db.Execute(Db.EVMELIX, "DELETE FROM DMS_CONTROL")
+        Try
+            Messages.Clear()
+            form = Transfer()
+            Assert.StartsWith("Exception occured in DoTransferDocuments:", Messages(1))
+            Assert.False(form.btnStop.Enabled)
+            Assert.EndsWith("^BATCH FINISH^^", File.ReadAllLines(SourceDataFile).Last)
+        Finally
+            Db.Insert(Db.EVMELIX, "DMS_CONTROL", "SUBFOLDER_COUNT", 1, "LEAFLET_SUBFOLDER_COUNT", 1)
+        End Try
     End Sub
 
     <Fact>
