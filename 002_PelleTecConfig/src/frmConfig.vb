@@ -267,7 +267,7 @@ Public Class frmConfig
         sqlBuilderEVMELIX.ConnectionString = mConfigEditor.propertyEVMELIXConnection
         ' Only when no MD3 connection is stored do the MD3 tab fields take the EVMELIX connection
         ' values; saving writes those fields back as both connections.
-        If mConfigEditor.propertyMD3Connection = "" Then
+        If sqlBuilderMD.ConnectionString = "" Then
             txtMDServer.Text = sqlBuilderEVMELIX.DataSource
             txtMDDatabase.Text = sqlBuilderEVMELIX.InitialCatalog
             txtMDUser.Text = sqlBuilderEVMELIX.UserID
