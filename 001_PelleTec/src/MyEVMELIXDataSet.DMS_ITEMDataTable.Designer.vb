@@ -1,11 +1,194 @@
+Option Strict Off
+Option Explicit On
+
 Partial Public Class MyEVMELIXDataSet
     Inherits Global.System.Data.DataSet
     
     '''<summary>
     '''Represents the strongly named DataTable class.
     '''</summary>
+    <Global.System.Serializable(),  _
+     Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
     Partial Public Class DMS_ITEMDataTable
         Inherits Global.System.Data.TypedTableBase(Of DMS_ITEMRow)
+        
+        Private columnITEM_ID As Global.System.Data.DataColumn
+        
+        Private columnFILENAME As Global.System.Data.DataColumn
+        
+        Private columnSUBFOLDER As Global.System.Data.DataColumn
+        
+        Private columnFILEDATE As Global.System.Data.DataColumn
+        
+        Private columnFILESIZE As Global.System.Data.DataColumn
+        
+        Private columnGROUP_ID As Global.System.Data.DataColumn
+        
+        Private columnDOCUMENT_DATE As Global.System.Data.DataColumn
+        
+        Private columnDATE_ENTERED As Global.System.Data.DataColumn
+        
+        Private columnMD_GUID As Global.System.Data.DataColumn
+        
+        Private columnDELETED As Global.System.Data.DataColumn
+        
+        Private columnDMS_ITEM_GUID As Global.System.Data.DataColumn
+        
+        Private columnROW_VERSION As Global.System.Data.DataColumn
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "DMS_ITEM"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
+            MyBase.New(info, context)
+            Me.InitVars
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property ITEM_IDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnITEM_ID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property FILENAMEColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFILENAME
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property SUBFOLDERColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSUBFOLDER
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property FILEDATEColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFILEDATE
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property FILESIZEColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFILESIZE
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property GROUP_IDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnGROUP_ID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property DOCUMENT_DATEColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDOCUMENT_DATE
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property DATE_ENTEREDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDATE_ENTERED
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property MD_GUIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMD_GUID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property DELETEDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDELETED
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property DMS_ITEM_GUIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDMS_ITEM_GUID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property ROW_VERSIONColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnROW_VERSION
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+         Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Default Public ReadOnly Property Item(ByVal index As Integer) As DMS_ITEMRow
+            Get
+                Return CType(Me.Rows(index),DMS_ITEMRow)
+            End Get
+        End Property
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Event DMS_ITEMRowChanging As DMS_ITEMRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Event DMS_ITEMRowChanged As DMS_ITEMRowChangeEventHandler
         
         <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Event DMS_ITEMRowDeleting As DMS_ITEMRowChangeEventHandler
@@ -240,341 +423,6 @@ Partial Public Class MyEVMELIXDataSet
             xs.Add(dsSchema)
             Return type
         End Function
-    End Class
-    
-    '''<summary>
-    '''Represents the strongly named DataTable class.
-    '''</summary>
-    <Global.System.Serializable(),  _
-     Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
-    Partial Public Class CM_PATIENTDataTable
-        Inherits Global.System.Data.TypedTableBase(Of CM_PATIENTRow)
-        
-        Private columnPATIENT_ID As Global.System.Data.DataColumn
-        
-        Private columnUR_NO As Global.System.Data.DataColumn
-        
-        Private columnEXTERNAL_ID As Global.System.Data.DataColumn
-        
-        Private columnPAYER_ID As Global.System.Data.DataColumn
-        
-        Private columnORIGIN_CODE As Global.System.Data.DataColumn
-        
-        Private columnTITLE As Global.System.Data.DataColumn
-        
-        Private columnSALUTATION As Global.System.Data.DataColumn
-        
-        Private columnFIRST_NAME As Global.System.Data.DataColumn
-        
-        Private columnMIDDLE_NAME As Global.System.Data.DataColumn
-        
-        Private columnSURNAME As Global.System.Data.DataColumn
-        
-        Private columnKNOWN_AS As Global.System.Data.DataColumn
-        
-        Private columnATSI As Global.System.Data.DataColumn
-        
-        Private columnGENDER_CODE As Global.System.Data.DataColumn
-        
-        Private columnSEXUALITY_CODE As Global.System.Data.DataColumn
-        
-        Private columnMARITAL_STATUS_CODE As Global.System.Data.DataColumn
-        
-        Private columnOCCUPATION_ID As Global.System.Data.DataColumn
-        
-        Private columnSTATUS_CODE As Global.System.Data.DataColumn
-        
-        Private columnCOUNTRY_OF_BIRTH_ID As Global.System.Data.DataColumn
-        
-        Private columnDOB As Global.System.Data.DataColumn
-        
-        Private columnDECEASED_DATE As Global.System.Data.DataColumn
-        
-        Private columnPHONE_HOME As Global.System.Data.DataColumn
-        
-        Private columnPHONE_WORK As Global.System.Data.DataColumn
-        
-        Private columnPHONE_MOBILE As Global.System.Data.DataColumn
-        
-        Private columnFAX As Global.System.Data.DataColumn
-        
-        Private columnSTREET_LINE_1 As Global.System.Data.DataColumn
-        
-        Private columnSTREET_LINE_2 As Global.System.Data.DataColumn
-        
-        Private columnSTREET_LINE_3 As Global.System.Data.DataColumn
-        
-        Private columnCITY As Global.System.Data.DataColumn
-        
-        Private columnPOSTCODE As Global.System.Data.DataColumn
-        
-        Private columnP_STREET_LINE_1 As Global.System.Data.DataColumn
-        
-        Private columnP_STREET_LINE_2 As Global.System.Data.DataColumn
-        
-        Private columnP_STREET_LINE_3 As Global.System.Data.DataColumn
-        
-        Private columnP_CITY As Global.System.Data.DataColumn
-        
-        Private columnP_POSTCODE As Global.System.Data.DataColumn
-        
-        Private columnPREFERRED_DOCTOR As Global.System.Data.DataColumn
-        
-        Private columnCHART_NO As Global.System.Data.DataColumn
-        
-        Private columnCHART_NO_PERSONAL As Global.System.Data.DataColumn
-        
-        Private columnCHART_STATUS_CODE As Global.System.Data.DataColumn
-        
-        Private columnPENSION_NO As Global.System.Data.DataColumn
-        
-        Private columnPENSION_CODE As Global.System.Data.DataColumn
-        
-        Private columnPENSION_EXPIRY_DATE As Global.System.Data.DataColumn
-        
-        Private columnDVA_NO As Global.System.Data.DataColumn
-        
-        Private columnSAFETY_NET_NO As Global.System.Data.DataColumn
-        
-        Private columnREFERRING_DOCTOR As Global.System.Data.DataColumn
-        
-        Private columnREFERRING_DATE As Global.System.Data.DataColumn
-        
-        Private columnREFERRING_CODE As Global.System.Data.DataColumn
-        
-        Private columnINSURANCE_COMPANY_ID As Global.System.Data.DataColumn
-        
-        Private columnINSURANCE_NO As Global.System.Data.DataColumn
-        
-        Private columnINSURANCE_TYPE As Global.System.Data.DataColumn
-        
-        Private columnMEDICARE_NO As Global.System.Data.DataColumn
-        
-        Private columnMEDICARE_INDEX As Global.System.Data.DataColumn
-        
-        Private columnMEDICARE_EXPIRY_DATE As Global.System.Data.DataColumn
-        
-        Private columnPHARM_CODE_1 As Global.System.Data.DataColumn
-        
-        Private columnPHARM_CODE_2 As Global.System.Data.DataColumn
-        
-        Private columnRESEARCH As Global.System.Data.DataColumn
-        
-        Private columnDATE_HCC As Global.System.Data.DataColumn
-        
-        Private columnSTATEMENT_HOLD As Global.System.Data.DataColumn
-        
-        Private columnSTAMP_CREATED_USER_ID As Global.System.Data.DataColumn
-        
-        Private columnSTAMP_CREATED_DATETIME As Global.System.Data.DataColumn
-        
-        Private columnSTAMP_USER_ID As Global.System.Data.DataColumn
-        
-        Private columnSTAMP_ACTION_CODE As Global.System.Data.DataColumn
-        
-        Private columnSTAMP_DATETIME As Global.System.Data.DataColumn
-        
-        Private columnHEAD_OF_FAMILY_ID As Global.System.Data.DataColumn
-        
-        Private columnRECEIVE_SMS As Global.System.Data.DataColumn
-        
-        Private columnROW_VERSION As Global.System.Data.DataColumn
-        
-        Private columnDEFAULT_PHONE As Global.System.Data.DataColumn
-        
-        Private columnPREFERRED_DOCTOR_LOCATION As Global.System.Data.DataColumn
-        
-        Private columnINSURANCE_COMPANY_NAME As Global.System.Data.DataColumn
-        
-        Private columnDispensingFee As Global.System.Data.DataColumn
-        
-        Private columnDefaultIdType As Global.System.Data.DataColumn
-        
-        Private columnePRESCRIBING_TYPE As Global.System.Data.DataColumn
-        
-        Private columnIS_CTG_PBS_REGISTERED As Global.System.Data.DataColumn
-        
-        Private columnPREFERRED_CONTACT As Global.System.Data.DataColumn
-        
-        Private columnALIASSURNAME As Global.System.Data.DataColumn
-        
-        Private columnALIASFIRSTNAME As Global.System.Data.DataColumn
-        
-        Private columnPCEHR_UPLOAD_CONSENT As Global.System.Data.DataColumn
-        
-        Private columnPCEHR_STATUS_ID As Global.System.Data.DataColumn
-        
-        Private columnPCEHR_STATUS_LAST_CHECKED_DATE As Global.System.Data.DataColumn
-        
-        Private columnCOUNTRY_OF_BIRTH_ID2 As Global.System.Data.DataColumn
-        
-        Private columnYEAR_ARRIVAL As Global.System.Data.DataColumn
-        
-        Private columnINTERPRETER_REQUIRED As Global.System.Data.DataColumn
-        
-        Private columnPREFERRED_MAILING_ADDRESS As Global.System.Data.DataColumn
-        
-        Private columnCM_PATIENT_GUID As Global.System.Data.DataColumn
-        
-        Private columnTRANSGENDER As Global.System.Data.DataColumn
-        
-        Private columnMEDICARE_GENDER_CODE As Global.System.Data.DataColumn
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub New()
-            MyBase.New
-            Me.TableName = "CM_PATIENT"
-            Me.BeginInit
-            Me.InitClass
-            Me.EndInit
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Friend Sub New(ByVal table As Global.System.Data.DataTable)
-            MyBase.New
-            Me.TableName = table.TableName
-            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
-                Me.CaseSensitive = table.CaseSensitive
-            End If
-            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
-                Me.Locale = table.Locale
-            End If
-            If (table.Namespace <> table.DataSet.Namespace) Then
-                Me.Namespace = table.Namespace
-            End If
-            Me.Prefix = table.Prefix
-            Me.MinimumCapacity = table.MinimumCapacity
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
-            MyBase.New(info, context)
-            Me.InitVars
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property PATIENT_IDColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnPATIENT_ID
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property UR_NOColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnUR_NO
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property EXTERNAL_IDColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnEXTERNAL_ID
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property PAYER_IDColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnPAYER_ID
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property ORIGIN_CODEColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnORIGIN_CODE
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property TITLEColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnTITLE
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property SALUTATIONColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnSALUTATION
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property FIRST_NAMEColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnFIRST_NAME
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property MIDDLE_NAMEColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnMIDDLE_NAME
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property SURNAMEColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnSURNAME
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property KNOWN_ASColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnKNOWN_AS
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property ATSIColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnATSI
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property GENDER_CODEColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnGENDER_CODE
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property SEXUALITY_CODEColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnSEXUALITY_CODE
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property MARITAL_STATUS_CODEColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnMARITAL_STATUS_CODE
-            End Get
-        End Property
-        
     End Class
     
 End Class
