@@ -12,7 +12,6 @@ Public Class clsSQLBlob
     Dim CommandString As String
     Const ChunkSize As Long = 10000000
     Dim CurrentPosition As Long
-    Dim strDummy As String
 
     ' The key is selected first, so the blob column is ordinal 1 for GetBytes.
     CommandString = "select " & SourcePrimaryKeyName & ",        " & SourceColumnName & " from   " & SourceTableName _
@@ -25,7 +24,6 @@ Public Class clsSQLBlob
       If Not DataRead.Read() Then Throw New InvalidOperationException("No row in " & SourceTableName & " where " & SourcePrimaryKeyName & " = " & PrimaryKeyValue)
       CurrentPosition = 0
       ReDim FileData(ChunkSize - 1)
-      strDummy = ""
 
       ' FileMode.Create replaces any existing file at DestFileName.
       fs = New FileStream(DestFileName, FileMode.Create)

@@ -454,9 +454,9 @@ Public Class frmMain
 
             Dim DMS_ItemRow As MyEVMELIXDataSet.DMS_ITEMRow = Me.MyEVMELIXDataSet.DMS_ITEM.NewDMS_ITEMRow
             Dim DMS_MDRow As MyEVMELIXDataSet.DMS_MDRow = Me.MyEVMELIXDataSet.DMS_MD.NewDMS_MDRow
-            Dim MDDocumentRow As MyEVMELIXDataSet.MD_DOCUMENTRow = Me.MyEVMELIXDataSet.MD_DOCUMENT.NewRow
+            Dim MDDocumentRow As MyEVMELIXDataSet.MD_DOCUMENTRow = Me.MyEVMELIXDataSet.MD_DOCUMENT.NewMD_DOCUMENTRow
             Dim filesize As Long = My.Computer.FileSystem.GetFileInfo(ZIPPath).Length
-            Dim FortDateStart As New DateTime(1, 1, 1)
+            Dim CreateDateDayOne As New DateTime(1, 1, 1)
 
 
             'Build/Insert the DMS_ITEM record
@@ -465,13 +465,13 @@ Public Class frmMain
             ' A CreateDate of 1 maps to 0001-01-01, and 2 maps to 0001-01-02. The same conversion
             ' is repeated for DOCUMENT_DATE, DATE_ENTERED and DOCUMENT_DATETIME, so all four must
             ' change together.
-            DMS_ItemRow.FILEDATE = DateAdd(DateInterval.Day, rowDocumentsToProcess.CreateDate - 1, FortDateStart)
+            DMS_ItemRow.FILEDATE = DateAdd(DateInterval.Day, rowDocumentsToProcess.CreateDate - 1, CreateDateDayOne)
             ' CInt throws for a zip larger than Integer.MaxValue bytes. The Catch below turns that
             ' into a failed push.
             DMS_ItemRow.FILESIZE = CInt(filesize)
             DMS_ItemRow.GROUP_ID = 3
-            DMS_ItemRow.DOCUMENT_DATE = DateAdd(DateInterval.Day, rowDocumentsToProcess.CreateDate - 1, FortDateStart)
-            DMS_ItemRow.DATE_ENTERED = DateAdd(DateInterval.Day, rowDocumentsToProcess.CreateDate - 1, FortDateStart)
+            DMS_ItemRow.DOCUMENT_DATE = DateAdd(DateInterval.Day, rowDocumentsToProcess.CreateDate - 1, CreateDateDayOne)
+            DMS_ItemRow.DATE_ENTERED = DateAdd(DateInterval.Day, rowDocumentsToProcess.CreateDate - 1, CreateDateDayOne)
             ' MD_GUID is stored as text in upper case with braces, for example
             ' "{3F2504E0-4F89-11D3-9A0C-0305E82C3301}". The other GUID columns take a Guid value.
             DMS_ItemRow.MD_GUID = "{" & Guid.NewGuid.ToString.ToUpper() & "}"
@@ -521,8 +521,7 @@ Public Class frmMain
                 MDDocumentRow.CATEGORY = enumDocumentType.Document
                 MDDocumentRow.DOCUMENT_TYPE = enumDocumentType.Document
             End If
-            MDDocumentRow.DOCUMENT_TRAY = 1
-            MDDocumentRow.DOCUMENT_DATETIME = DateAdd(DateInterval.Day, rowDocumentsToProcess.CreateDate - 1, FortDateStart)
+            MDDocumentRow.DOCUMENT_DATETIME = DateAdd(DateInterval.Day, rowDocumentsToProcess.CreateDate - 1, CreateDateDayOne)
             MDDocumentRow.SUBJECT = DMS_MDRow.SUBJECT
             MDDocumentRow.DESCRIPTION = DMS_MDRow.DESCRIPTION
             MDDocumentRow.DOCUMENT_FROM = ""

@@ -10,9 +10,7 @@ Module modStorage
     ' Returns 0 when no file exists yet; content that is not an integer makes Integer.Parse throw.
     If My.Computer.FileSystem.FileExists(My.Application.Info.DirectoryPath & "\" & FileName) Then
       Dim sData As String = My.Computer.FileSystem.ReadAllText(My.Application.Info.DirectoryPath & "\" & FileName)
-      Dim LastProcessedDocumentID As Integer = 0
-      LastProcessedDocumentID = Integer.Parse(sData)
-      Return LastProcessedDocumentID
+      Return Integer.Parse(sData)
     Else
       Return 0
     End If
