@@ -23,8 +23,8 @@ Public Class clsConfig
     ''' <summary>
     ''' Loads the whole file now; edits stay in memory until Save.
     ''' </summary>
-    Public Sub New(ByVal pIniFileLocation As String)
-        mFileLoc = pIniFileLocation
+    Public Sub New(ByVal pConfigFileLocation As String)
+        mFileLoc = pConfigFileLocation
         mXmlDoc = New XmlDocument()
         mXmlDoc.Load(mFileLoc)
     End Sub
@@ -74,10 +74,10 @@ Public Class clsConfig
 
 
     Private Function GetConnectionString(ByVal connectionName As String) As String
-        For Each ls In mXmlDoc.DocumentElement.Item("connectionStrings").ChildNodes
+        For Each ls As XmlNode In mXmlDoc.DocumentElement.Item("connectionStrings").ChildNodes
             ' Only the first entry with this name is read; none gives an empty string.
-            If CType(ls, XmlNode).Attributes("name").Value = connectionName Then
-                Return CType(ls, XmlNode).Attributes("connectionString").Value
+            If ls.Attributes("name").Value = connectionName Then
+                Return ls.Attributes("connectionString").Value
             End If
         Next
         Return ""
@@ -86,9 +86,9 @@ Public Class clsConfig
     Private Sub SetConnectionString(ByVal connectionName As String, ByVal newConnect As String)
         ' Every entry with a matching name is updated, not just the first; a name that is absent
         ' changes nothing.
-        For Each ls In mXmlDoc.DocumentElement.Item("connectionStrings").ChildNodes
-            If CType(ls, XmlNode).Attributes("name").Value = connectionName Then
-                CType(ls, XmlNode).Attributes("connectionString").Value = newConnect
+        For Each ls As XmlNode In mXmlDoc.DocumentElement.Item("connectionStrings").ChildNodes
+            If ls.Attributes("name").Value = connectionName Then
+                ls.Attributes("connectionString").Value = newConnect
             End If
         Next
     End Sub
@@ -151,10 +151,10 @@ Public Class clsConfig
     Private Function GetAppSettingString(ByVal settingName As String) As String
         ' Settings sit under applicationSettings/<AppSettingsNamespace>/setting and match on a
         ' bare name, unlike connection strings, which use the prefixed names above.
-        For Each ls In mXmlDoc.DocumentElement.SelectNodes("applicationSettings/" & AppSettingsNamespace & "/setting")
-            If CType(ls, XmlNode).Attributes("name").Value = settingName Then
+        For Each ls As XmlNode In mXmlDoc.DocumentElement.SelectNodes("applicationSettings/" & AppSettingsNamespace & "/setting")
+            If ls.Attributes("name").Value = settingName Then
                 ' InnerText returns the text of the value element inside the setting.
-                Return CType(ls, XmlNode).InnerText
+                Return ls.InnerText
             End If
         Next
         ' A missing setting gives an empty string, which makes the integer getters below throw on
@@ -163,12 +163,12 @@ Public Class clsConfig
     End Function
 
     Private Sub SetAppSettingString(ByVal settingName As String, ByVal newValue As String)
-        For Each ls In mXmlDoc.DocumentElement.SelectNodes("applicationSettings/" & AppSettingsNamespace & "/setting")
-            If CType(ls, XmlNode).Attributes("name").Value = settingName Then
+        For Each ls As XmlNode In mXmlDoc.DocumentElement.SelectNodes("applicationSettings/" & AppSettingsNamespace & "/setting")
+            If ls.Attributes("name").Value = settingName Then
                 ' InnerXml parses markup, so the value is escaped first; an unescaped & or < would
                 ' throw or add elements. This replaces everything inside the setting with one
                 ' value element.
-                CType(ls, XmlNode).InnerXml = "<value>" & System.Security.SecurityElement.Escape(newValue) & "</value>"
+                ls.InnerXml = "<value>" & System.Security.SecurityElement.Escape(newValue) & "</value>"
             End If
         Next
     End Sub

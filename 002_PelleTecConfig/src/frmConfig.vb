@@ -124,7 +124,7 @@ Public Class frmConfig
     ''' <summary>
     ''' Closes without saving, so all edits since load are lost.
     ''' </summary>
-    Private Sub btnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancel.Click
+    Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancel.Click
         Me.Close()
     End Sub
 
@@ -228,7 +228,7 @@ Public Class frmConfig
 
     Private Sub GetDatabaseConnections()
 
-        'Plitt connstr into key elements and display
+        'Split connstr into key elements and display
         'Populate BC tab from configEditor settings
         Dim sqlBuilder As New SqlConnectionStringBuilder
         Dim sqlBuilderMD As New SqlConnectionStringBuilder
