@@ -184,13 +184,12 @@ Public Class frmConfig
         txtMisaviaServer.Text = oBC.BCServerNameForProfile(sProfileName)
         txtMisaviaDatabase.Text = oBC.BCDatabaseNameForProfile(sProfileName)
         txtMisaviaUser.Text = oBC.BCUserNameForProfile(sProfileName)
-        ' An empty user name for the profile means a trusted connection. For any named user the
-        ' password is emptied for the user to type; none is read from the profile.
+        ' The password is emptied for the user to type; none is read from the profile. An empty
+        ' user name for the profile means a trusted connection.
+        txtMisaviaPassword.Text = ""
         If txtMisaviaUser.Text = "" Then
-            txtMisaviaPassword.Text = ""
             chkMisaviaTrusted.Checked = True
         Else
-            txtMisaviaPassword.Text = ""
             chkMisaviaTrusted.Checked = False
         End If
 
